@@ -1,0 +1,66 @@
+Imports CrystalDecisions.CrystalReports.Engine
+Imports System.ComponentModel
+
+'''<summary>
+'''Summary description for Label_Readers_school_700_350.
+'''</summary>
+Public Class Label_Readers_school_700_350
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+
+    Public Sub New()
+        MyBase.New()
+    End Sub
+
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "Label_Readers_school_700_350.rpt"
+        End Get
+        Set(ByVal Value As String)
+        End Set
+    End Property
+
+#Region "Report Sections"
+
+    <System.ComponentModel.Browsable(False), _
+     System.ComponentModel.DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)> _
+    Public ReadOnly Property Section1() As Section
+        Get
+            Return Me.ReportDefinition.Sections(0)
+        End Get
+    End Property
+
+    <System.ComponentModel.Browsable(False), _
+     System.ComponentModel.DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)> _
+    Public ReadOnly Property Section2() As Section
+        Get
+            Return Me.ReportDefinition.Sections(1)
+        End Get
+    End Property
+
+    <System.ComponentModel.Browsable(False), _
+     System.ComponentModel.DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)> _
+    Public ReadOnly Property Section3() As Section
+        Get
+            Return Me.ReportDefinition.Sections(2)
+        End Get
+    End Property
+
+    <System.ComponentModel.Browsable(False), _
+     System.ComponentModel.DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)> _
+    Public ReadOnly Property Section4() As Section
+        Get
+            Return Me.ReportDefinition.Sections(3)
+        End Get
+    End Property
+
+    <System.ComponentModel.Browsable(False), _
+     System.ComponentModel.DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)> _
+    Public ReadOnly Property Section5() As Section
+        Get
+            Return Me.ReportDefinition.Sections(4)
+        End Get
+    End Property
+
+#End Region
+
+End Class
