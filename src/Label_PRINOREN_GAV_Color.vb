@@ -1,0 +1,16 @@
+Imports CrystalDecisions.CrystalReports.Engine
+
+'''<summary>
+'''Summary description for Label_PRINOREN_GAV_Color.
+'''</summary>
+Public Class Label_PRINOREN_GAV_Color
+    Inherits ReportClass
+
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "Label_PRINOREN_GAV_Color.rpt"
+        End Get
+        Set(ByVal Value As String)
+        End Set
+    End Property
+End Class

@@ -1,0 +1,16 @@
+Imports CrystalDecisions.CrystalReports.Engine
+
+'''<summary>
+'''Summary description for Label_Readers_700_250_7_11.
+'''</summary>
+Public Class Label_Readers_700_250_7_11
+    Inherits ReportClass
+
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "Label_Readers_700_250_7_11.rpt"
+        End Get
+        Set(ByVal Value As String)
+        End Set
+    End Property
+End Class
