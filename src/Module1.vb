@@ -383,7 +383,7 @@ Module Module1
     Public Sub writeConfFile()
         Try
             Dim st As System.IO.StreamWriter
-            st = New System.IO.StreamWriter(Application.StartupPath & "\conf.dat", False, System.Text.Encoding.UTF8)
+            st = New System.IO.StreamWriter(Application.StartupPath & "\Conf.DAT", False, System.Text.Encoding.UTF8)
             st.WriteLine(dbPath)
             st.WriteLine(dbFileName)
             st.WriteLine(gbpath)

@@ -335,7 +335,7 @@ Public Class frmAddAlmaBooksToList
             File.Delete(Application.StartupPath & "\" & "alma.txt")
         End If
         Dim barcodeArg As String = barcode.Text.Replace("""", "")
-        Shell(Application.StartupPath & "\" & "AlmaApiRead.exe " & AlmaAPIkey & " """ & barcodeArg & """", AppWinStyle.NormalFocus, True)
+        Shell(Path.Combine(Application.StartupPath, "AlmaApiRead.exe") & " " & AlmaAPIkey & " """ & barcodeArg & """", AppWinStyle.NormalFocus, True)
         If Not File.Exists(Application.StartupPath & "\" & "alma.txt") Then
             Cursor = Cursors.Default
             CMsgBox("תקלה בחיפוש/ברקוד לא נמצא")
