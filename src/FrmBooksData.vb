@@ -94,6 +94,8 @@ Err_:
             Dim NewForm As New frmAddBooksData : NewForm.tabCtrl = MainForm.TabControl1
             Dim newTabPage As New TabPage : newTabPage.Parent = MainForm.TabControl1 : newTabPage.Text = NewForm.Text : newTabPage.Show()
             NewForm.tabPag = newTabPage
+            ' Set before Show: under Mono, setting it in Load while a maximized child is open hangs.
+            NewForm.MdiParent = MainForm
             NewForm.Show() : MainForm.TabControl1.SelectedTab = newTabPage
         Catch ex As Exception
             CMsgBox("התקלה הבאה אירעה" & vbCrLf & ex.Message)

@@ -453,6 +453,8 @@ Public Class frmMainNew
             tb.Text = frmAddBooksData.Text
             tb.Show()
             frmAddBooksData.tabPag = tb
+            ' Set before Show: under Mono, setting it in Load while a maximized child is open hangs.
+            frmAddBooksData.MdiParent = MainForm
             frmAddBooksData.Show()
             MainForm.TabControl1.SelectedTab = tb
         Catch ex As Exception

@@ -1,5 +1,31 @@
 Public Class StartTests
     <Fact>
+    Public Sub TheLicenceScreenRefusesEveryPasswordAndKeepsTheProgramClosed()
+        Ui.Run(Sub()
+                   Ui.Start()
+                   Dim hidden As Char
+                   Ui.Answer(Of FrmStart)(Sub(f)
+                                              Ui.Answer(Of frmInputBox)(Sub(box)
+                                                                            box.Text1.Text = "1234"
+                                                                            box.cmdOk.PerformClick()
+                                                                        End Sub)
+                                              f.Cmd30days.PerformClick()
+                                              Ui.Answer(Of frmInputBox)(Sub(box)
+                                                                            hidden = box.Text1.PasswordChar
+                                                                            box.Text1.Text = "secret"
+                                                                            box.cmdOk.PerformClick()
+                                                                        End Sub)
+                                              f.CmdAllways.PerformClick()
+                                              f.Close()
+                                          End Sub)
+                   Assert.False(get_pass_demo())
+                   Assert.Equal("*"c, hidden)
+                   Assert.Equal(2, Ui.Messages.Count)
+                   Assert.All(Ui.Messages, Sub(m) Assert.StartsWith("הסיסמה שגויה", m))
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub FirstStartAddsTheUpgradeColumnsOnceMakesTheConfDatabaseAndEnablesTheMenus()
         Ui.Run(Sub()
                    Ui.Start()

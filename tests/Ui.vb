@@ -13,6 +13,7 @@ Public Module Ui
     Private ReadOnly work As New BlockingCollection(Of Action)
     Private uiThread As Thread
     Private ReadOnly answers As New List(Of KeyValuePair(Of Type, Action(Of Form)))
+    Private ReadOnly handled As New HashSet(Of Form)
     Public ReadOnly Messages As New List(Of String)
     Public ReadOnly Reports As New List(Of String)
     ' The files that the next open-file dialogs choose.
@@ -56,14 +57,15 @@ Public Module Ui
         answers.Add(New KeyValuePair(Of Type, Action(Of Form))(GetType(T), Sub(f) handler(CType(f, T))))
     End Sub
 
+    ' A handler runs from the message loop, not inside the tick, so the dialogs it opens are answered too.
     Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            If Not f.Visible OrElse Not f.Modal Then Continue For
+            If Not f.Visible OrElse Not f.Modal OrElse handled.Contains(f) Then Continue For
+            handled.Add(f)
             Dim i As Integer = answers.FindIndex(Function(a) a.Key Is f.GetType())
             If i >= 0 Then
-                Dim handler As Action(Of Form) = answers(i).Value
+                f.BeginInvoke(answers(i).Value, f)
                 answers.RemoveAt(i)
-                handler(f)
             ElseIf f.GetType().Name = "DialogForm" And FilesToOpen.Count > 0 Then
                 f.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle <> ComboBoxStyle.DropDownList).Text = FilesToOpen.Dequeue()
                 f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
@@ -76,8 +78,9 @@ Public Module Ui
             ElseIf TypeOf f Is frmFlashBox Then
                 Messages.Add(CType(f, frmFlashBox).lblCounter.Text)
                 f.Close()
+            Else
+                handled.Remove(f)
             End If
-            Exit For
         Next
     End Sub
 
@@ -93,11 +96,12 @@ Public Module Ui
             MainForm.Dispose()
         End If
         answers.Clear()
+        handled.Clear()
         FilesToOpen.Clear()
         Messages.Clear()
         Reports.Clear()
         MsgAnswer = DialogResult.Yes
-        For Each pattern As String In {"*.upd", "*.mdb", "Data_*.xls", "alma*"}
+        For Each pattern As String In {"*.upd", "*.mdb", "Data_*.xls", "alma*", "whdot.jpg", "logo.jpg"}
             For Each f As String In IO.Directory.GetFiles(Folder, pattern)
                 IO.File.Delete(f)
             Next
@@ -154,6 +158,21 @@ Public Module Ui
 
     Public Function Child(Of T As Form)() As T
         Return MainForm.MdiChildren.OfType(Of T)().Last()
+    End Function
+
+    ' A double click on a row of a grid, as the user makes it.
+    Public Sub DoubleClick(ByVal grid As DataGridView, ByVal row As Integer)
+        grid.CurrentCell = grid.Rows(row).Cells(0)
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(0, row)})
+    End Sub
+
+    ' A picture file beside the program.
+    Public Function Picture(ByVal name As String, ByVal color As Color) As String
+        Using b As New Bitmap(4, 4)
+            Graphics.FromImage(b).Clear(color)
+            b.Save(Folder & "/" & name, Imaging.ImageFormat.Png)
+        End Using
+        Return Folder & "/" & name
     End Function
 
     ' Lets the window thread handle what is waiting: loads, activations, timers.
