@@ -36,6 +36,10 @@ Public Module Ui
                          Catch ex As Exception
                              failure = ex
                          Finally
+                             ' Closed dialogs are disposed here: Mono's finalizer cannot dispose a form.
+                             For Each f As Form In handled
+                                 If Not f.Visible Then f.Dispose()
+                             Next
                              done.Set()
                          End Try
                      End Sub)
