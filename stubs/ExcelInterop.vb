@@ -58,7 +58,7 @@ Namespace Global.Microsoft.Office.Interop.Excel
                     Dim cell As Range = Nothing
                     If sheet.Used.TryGetValue(r & "," & c, cell) Then cells(c - 1) = Convert.ToString(cell.Value)
                 Next
-                lines.Add(String.Join(vbTab, cells))
+                lines.Add(String.Join(vbTab, cells).TrimEnd(ControlChars.Tab))
             Next
             IO.File.WriteAllLines(CStr(Filename), lines.ToArray(), Text.Encoding.UTF8)
         End Sub

@@ -66,6 +66,8 @@ Public Module Ui
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Not f.Visible OrElse Not f.Modal OrElse handled.Contains(f) Then Continue For
             handled.Add(f)
+            ' A new dialog is activated, as a window manager does; Xvfb has none.
+            f.BeginInvoke(New Action(Sub() GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {EventArgs.Empty})))
             Dim i As Integer = answers.FindIndex(Function(a) a.Key Is f.GetType())
             If i >= 0 Then
                 f.BeginInvoke(answers(i).Value, f)
@@ -82,8 +84,6 @@ Public Module Ui
             ElseIf TypeOf f Is frmFlashBox Then
                 Messages.Add(CType(f, frmFlashBox).lblCounter.Text)
                 f.Close()
-            Else
-                handled.Remove(f)
             End If
         Next
     End Sub
