@@ -210,8 +210,8 @@ Public Class frmMainNew
             End If
             commOpen.FileName = "barcode1"
             commOpen.InitialDirectory = HASAVAPathFile
-            ' With ExtFileBooks = "txt" this gives "txt files (*.txt)|*.txt|All files (*.*)|*.*".
-            commOpen.Filter = ExtFileBooks & " files (*." & ExtFileBooks & ")|*." & ExtFileBooks & "|All files (*.*)|*.*"
+            ' With ExtFileRusit = "txt" this gives "txt files (*.txt)|*.txt|All files (*.*)|*.*".
+            commOpen.Filter = ExtFileRusit & " files (*." & ExtFileRusit & ")|*." & ExtFileRusit & "|All files (*.*)|*.*"
             If commOpen.ShowDialog <> Windows.Forms.DialogResult.OK Then Exit Sub
             If commOpen.FileName = "" Then Exit Sub
             If FileExists(commOpen.FileName) = False Then

@@ -54,7 +54,9 @@ Public Class ImportTests
                    Ui.Start()
                    Ui.FilesToOpen.Enqueue(WriteFile("barcode1.txt", Tagged("TI:Kniga", "CA:?AB?CD?", "CN1:?12?", "CBR:7001", "@@:"), System.Text.Encoding.Unicode))
                    PrintFirstType()
+                   ExtFileRusit = "rus"
                    MainForm.MenuBooksR()
+                   Assert.StartsWith("rus files (*.rus)", MainForm.commOpen.Filter)
                    Assert.Equal({"?AB?CD?", "?12?"}, {Book(0)("Category1"), Book(0)("Category2")})
                    Assert.Single(Ui.Reports)
                End Sub)

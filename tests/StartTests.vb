@@ -36,6 +36,13 @@ Public Class StartTests
                    Assert.Equal(0, Ui.Rows("select * from PrgConf", "prinorenConf.mdb").Rows.Count)
                    Assert.Equal(0, Ui.Rows("select * from colors", "prinorenConf.mdb").Rows.Count)
                    Assert.True(MainForm.MenuReaders.Enabled And MainForm.cmdRussit.Enabled)
+                   Dim about As String = ""
+                   Ui.Answer(Of frmAbout)(Sub(f)
+                                              about = f.Label1.Text
+                                              f.Close()
+                                          End Sub)
+                   MainForm.menuAbout.PerformClick()
+                   Assert.Contains(vbCrLf & "גרסה ", about)
                    ' A second start: the markers keep the upgrades from running again.
                    ExecuteData("insert into PrgConf (AlmaAPIkey) VALUES ('k1')", cnConfString)
                    DB_UPDS()
