@@ -219,6 +219,10 @@ Public Class ImportTests
                                                End Sub)
                    Ui.Answer(Of frmAddAlmaBooksToList)(Sub(f)
                                                            f.cmdOk.PerformClick()
+                                                           AlmaAPIkey = ""
+                                                           f.barcode.Text = "5001"
+                                                           f.cmdOk.PerformClick()
+                                                           AlmaAPIkey = "KEY"
                                                            f.barcode.Text = "9"
                                                            f.cmdOk.PerformClick()
                                                            f.barcode.Text = "5001"
@@ -231,7 +235,7 @@ Public Class ImportTests
                                                        End Sub)
                    MainForm.MenuBooks_Click(MainForm, EventArgs.Empty)
                    Assert.Equal("1", asked)
-                   Assert.Equal({"ברקוד לא נמצא"}, Ui.Messages.Where(Function(m) m.Contains("ברקוד")))
+                   Assert.Equal({"תקלה בחיפוש/ברקוד לא נמצא", "ברקוד לא נמצא"}, Ui.Messages.Where(Function(m) m.Contains("ברקוד")))
                    Dim rows As DataTable = Ui.Rows("select * from DataTbl order by LineID")
                    Assert.Equal({"5001", "6001"}, rows.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Barcode1"))))
                    Assert.Equal({"Sefer", "*5001*", "813 AB CD", "red", "813", "AB", "CD"}, {rows.Rows(0)("Title"), rows.Rows(0)("Barcode2"), rows.Rows(0)("Category1"), rows.Rows(0)("Category2"), rows.Rows(0)("Line1"), rows.Rows(0)("Line2"), rows.Rows(0)("Line3")})

@@ -42,12 +42,15 @@ Public Class PrintTests
     End Sub
 
     <Fact>
-    Public Sub BlankLabelsForceOneCopyAndGoAfterTheViewerWhileCancelPrintsNothing()
+    Public Sub BlankLabelsForceOneCopyAndGoAfterTheViewerWhileCancelOrNoRowsPrintNothing()
         Ui.Run(Sub()
                    Ui.Start()
                    IO.File.WriteAllText(Ui.Folder & "/whdot.jpg", "white dot")
-                   AddBook("Alpha")
                    Dim list As FrmBooksData = BooksList()
+                   Ui.Answer(Of frmChosseRDP)(Sub(f) f.lstJobs.SelectedIndex = 0)
+                   list.cmdPrint.PerformClick()
+                   Assert.Equal("לא נמצאו שורות להדפסה", Ui.Messages.Last())
+                   AddBook("Alpha")
                    Ui.Answer(Of frmChosseRDP)(Sub(f) f.Close())
                    list.cmdPrint.PerformClick()
                    Assert.Empty(Ui.Reports)
