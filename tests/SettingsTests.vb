@@ -1,11 +1,4 @@
 Public Class SettingsTests
-    Private Shared Sub Type(ByVal text As String)
-        Ui.Answer(Of frmInputBox)(Sub(f)
-                                      f.Text1.Text = text
-                                      f.cmdOk.PerformClick()
-                                  End Sub)
-    End Sub
-
     <Fact>
     Public Sub SavedSettingsAreWrittenWhereTheNextStartReadsThem()
         Ui.Run(Sub()
@@ -54,10 +47,10 @@ Public Class SettingsTests
                    Ui.Start()
                    Ui.Answer(Of frmEditConfig)(Sub(f)
                                                    f.MangProgAlma.Checked = True
-                                                   Type("guess")
+                                                   Ui.Type("guess")
                                                    f.cmdApiKey.PerformClick()
-                                                   Type("MAINTENANCE_PASSWORD")
-                                                   Type("KEY-1")
+                                                   Ui.Type("MAINTENANCE_PASSWORD")
+                                                   Ui.Type("KEY-1")
                                                    f.cmdApiKey.PerformClick()
                                                    f.cmdYes.PerformClick()
                                                End Sub)
@@ -95,7 +88,7 @@ Public Class SettingsTests
                    Assert.Equal({"נא לבחור תמונה", "הנתונים נשמרו", "רשומה כבר קיימת"}, Ui.Messages)
                    Assert.Equal(1, colours.DataGridView1.RowCount)
                    Assert.IsType(Of Bitmap)(colours.DataGridView1.Rows(0).Cells("pic").Value)
-                   Type("Q")
+                   Ui.Type("Q")
                    colours.cmdFilter.PerformClick()
                    Assert.Equal(0, colours.DataGridView1.RowCount)
                    colours.subrefresh()
@@ -109,7 +102,7 @@ Public Class SettingsTests
                    Assert.Equal("", getColorPic("REDDISH", "ALL"))
                    Assert.Equal(red, getColorPic("RED", "ALL"))
                    Ui.Answer(Of frmEditColor)(Sub(f)
-                                                  Type("1234")
+                                                  Ui.Type("1234")
                                                   f.cmdDell.PerformClick()
                                               End Sub)
                    Ui.DoubleClick(colours.DataGridView1, 0)

@@ -5,10 +5,7 @@ Public Class StartTests
                    Ui.Start()
                    Dim hidden As Char
                    Ui.Answer(Of FrmStart)(Sub(f)
-                                              Ui.Answer(Of frmInputBox)(Sub(box)
-                                                                            box.Text1.Text = "1234"
-                                                                            box.cmdOk.PerformClick()
-                                                                        End Sub)
+                                              Ui.Type("1234")
                                               f.Cmd30days.PerformClick()
                                               Ui.Answer(Of frmInputBox)(Sub(box)
                                                                             hidden = box.Text1.PasswordChar

@@ -164,6 +164,14 @@ Public Module Ui
         Return MainForm.MdiChildren.OfType(Of T)().Last()
     End Function
 
+    ' Types the text into the next input box and confirms it.
+    Public Sub Type(ByVal text As String)
+        Answer(Of frmInputBox)(Sub(f)
+                                   f.Text1.Text = text
+                                   f.cmdOk.PerformClick()
+                               End Sub)
+    End Sub
+
     ' A double click on a row of a grid, as the user makes it.
     Public Sub DoubleClick(ByVal grid As DataGridView, ByVal row As Integer)
         grid.CurrentCell = grid.Rows(row).Cells(0)
