@@ -7,7 +7,7 @@ Imports Mono.Data.Sqlite
 ''' <summary>
 ''' Runs each test on one window thread, as the program runs, and answers the modal dialogs that
 ''' the program opens: a handler queued with Answer takes the next dialog of its type; message
-''' boxes are recorded and answered with MsgAnswer; the report viewer is recorded and closed.
+''' boxes are recorded and answered Yes; the report viewer is recorded and closed.
 ''' </summary>
 Public Module Ui
     Private ReadOnly work As New BlockingCollection(Of Action)
@@ -18,7 +18,6 @@ Public Module Ui
     Public ReadOnly Reports As New List(Of String)
     ' The files that the next open-file dialogs choose.
     Public ReadOnly FilesToOpen As New Queue(Of String)
-    Public MsgAnswer As DialogResult = DialogResult.Yes
     Public ReadOnly Folder As String = Application.StartupPath
 
     Public Sub Run(ByVal body As Action)
@@ -80,7 +79,7 @@ Public Module Ui
                 f.Close()
             ElseIf f.GetType().Name = "MessageBoxForm" Then
                 Messages.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
-                f.DialogResult = MsgAnswer
+                f.DialogResult = DialogResult.Yes
             ElseIf TypeOf f Is frmFlashBox Then
                 Messages.Add(CType(f, frmFlashBox).lblCounter.Text)
                 f.Close()
@@ -104,7 +103,6 @@ Public Module Ui
         FilesToOpen.Clear()
         Messages.Clear()
         Reports.Clear()
-        MsgAnswer = DialogResult.Yes
         For Each pattern As String In {"*.upd", "*.mdb", "Data_*.xls", "alma*", "whdot.jpg", "logo.jpg"}
             For Each f As String In IO.Directory.GetFiles(Folder, pattern)
                 IO.File.Delete(f)
@@ -186,13 +184,4 @@ Public Module Ui
         End Using
         Return Folder & "/" & name
     End Function
-
-    ' Lets the window thread handle what is waiting: loads, activations, timers.
-    Public Sub Pump(Optional ByVal milliseconds As Integer = 300)
-        Dim until As DateTime = DateTime.Now.AddMilliseconds(milliseconds)
-        Do While DateTime.Now < until
-            Application.DoEvents()
-            Thread.Sleep(20)
-        Loop
-    End Sub
 End Module
