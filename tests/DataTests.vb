@@ -15,6 +15,8 @@ Public Class DataTests
                    AddBook("Beta", "S2", "12")
                    list.cmdRefresh.PerformClick()
                    Assert.Equal(2, list.DataGridView1.RowCount)
+                   list.cmdAdd.PerformClick()
+                   Assert.Equal("", Ui.Child(Of frmAddBooksData)().Barcode1.Text)
                End Sub)
     End Sub
 
@@ -58,6 +60,7 @@ Public Class DataTests
                    Ui.Start()
                    IO.File.WriteAllText(Ui.Folder & "/whdot.jpg", "white dot")
                    Dim cover As String = Ui.Picture("cover.png", Color.Blue)
+                   MainForm.MenuDataList.PerformClick()
                    MainForm.MenuNewData.PerformClick()
                    Dim add As frmAddBooksData = Ui.Child(Of frmAddBooksData)()
                    add.cmdOk.PerformClick()
