@@ -40,6 +40,8 @@ Namespace Global.CrystalDecisions.CrystalReports.Engine
     Public Class FieldObject
         Inherits ReportObject
         Public Width As Integer = 1
+        ' The data column that the field shows.
+        Friend Column As String
     End Class
 
     Public Class Section
@@ -75,7 +77,7 @@ Namespace Global.CrystalDecisions.CrystalReports.Engine
                 If found Is Nothing Then
                     Dim column As String = name.TrimEnd("0123456789".ToCharArray())
                     If report.DataSource IsNot Nothing AndAlso report.DataSource.Columns.Contains(column) Then
-                        found = New FieldObject With {.Name = name}
+                        found = New FieldObject With {.Name = name, .Column = column}
                     Else
                         found = New TextObject With {.Name = name}
                     End If
@@ -128,7 +130,7 @@ Namespace Global.CrystalDecisions.CrystalReports.Engine
             Dim hidden As New List(Of String)
             For Each o As ReportObject In ReportDefinition.ReportObjects
                 If TypeOf o Is TextObject Then lines.Add(o.Name & ": " & CType(o, TextObject).Text)
-                If TypeOf o Is FieldObject AndAlso CType(o, FieldObject).Width = 0 Then hidden.Add(o.Name.TrimEnd("0123456789".ToCharArray()))
+                If TypeOf o Is FieldObject AndAlso CType(o, FieldObject).Width = 0 Then hidden.Add(CType(o, FieldObject).Column)
             Next
             If DataSource IsNot Nothing Then
                 For Each row As DataRow In DataSource.Rows

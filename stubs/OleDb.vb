@@ -55,6 +55,18 @@ Namespace Global.System.Data.OleDb
             If Sqlite.State <> ConnectionState.Open Then Sqlite.Open()
         End Sub
 
+        ' Runs the work on the open database, opening it for the work where it was closed and
+        ' closing it again after.
+        Friend Function WhileOpen(Of T)(ByVal work As Func(Of T)) As T
+            Dim wasOpen As Boolean = Sqlite IsNot Nothing AndAlso Sqlite.State = ConnectionState.Open
+            Open()
+            Try
+                Return work()
+            Finally
+                If Not wasOpen Then Close()
+            End Try
+        End Function
+
         Public Sub Close()
             If Sqlite IsNot Nothing Then Sqlite.Close()
         End Sub
@@ -179,7 +191,6 @@ Namespace Global.System.Data.OleDb
             Return Fill(dataSet, "Table")
         End Function
 
-        ' Opens the connection for the fill where it was closed and closes it again after.
         Public Function Fill(ByVal dataSet As DataSet, ByVal srcTable As String) As Integer
             Dim cn As OleDbConnection = SelectCommand.Connection
             If cn.IsWorkbook Then
@@ -188,26 +199,15 @@ Namespace Global.System.Data.OleDb
                 dataSet.Tables.Add(table)
                 Return table.Rows.Count
             End If
-            Dim wasOpen As Boolean = cn.Sqlite IsNot Nothing AndAlso cn.Sqlite.State = ConnectionState.Open
-            cn.Open()
-            Try
-                Inner = New SqliteDataAdapter(SelectCommand.ToSqlite())
-                Return Inner.Fill(dataSet, srcTable)
-            Finally
-                If Not wasOpen Then cn.Close()
-            End Try
+            Return cn.WhileOpen(Function()
+                                    Inner = New SqliteDataAdapter(SelectCommand.ToSqlite())
+                                    Return Inner.Fill(dataSet, srcTable)
+                                End Function)
         End Function
 
         ' Writes the rows added to the table through the INSERT of the command builder.
         Public Function Update(ByVal dataSet As DataSet, ByVal srcTable As String) As Integer
-            Dim cn As OleDbConnection = SelectCommand.Connection
-            Dim wasOpen As Boolean = cn.Sqlite.State = ConnectionState.Open
-            cn.Open()
-            Try
-                Return Inner.Update(dataSet, srcTable)
-            Finally
-                If Not wasOpen Then cn.Close()
-            End Try
+            Return SelectCommand.Connection.WhileOpen(Function() Inner.Update(dataSet, srcTable))
         End Function
 
         Public Sub Dispose() Implements IDisposable.Dispose
