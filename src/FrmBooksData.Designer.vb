@@ -272,7 +272,7 @@ Partial Class FrmBooksData
         '
         'title
         '
-        Me.title.DataPropertyName = "title"
+        Me.title.DataPropertyName = "Title"
         Me.title.HeaderText = "כותרת"
         Me.title.Name = "title"
         Me.title.ReadOnly = True

@@ -76,6 +76,7 @@ Module ModuleReadersSapirU
             newRow("RPH2") = Mid(RPH2, 1, 30)
             newRow("RFAX") = Mid(RFAX, 1, 30)
             newRow("RSTR") = Mid(RSTR, 1, 30)
+            newRow("RHN") = Mid(RHN, 1, 30)
             newRow("RADR") = Mid(RADR, 1, 61)
             newRow("RCT") = Mid(RCT, 1, 30)
             newRow("RCNTRY") = Mid(RCNTRY, 1, 30)

@@ -167,7 +167,7 @@
         '
         'title
         '
-        Me.title.DataPropertyName = "title"
+        Me.title.DataPropertyName = "Title"
         Me.title.HeaderText = "כותרת"
         Me.title.Name = "title"
         Me.title.ReadOnly = True

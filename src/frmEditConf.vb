@@ -69,10 +69,10 @@ Friend Class frmEditConf
 
                 If commOpen.FileName <> "" Then
                     If FileExists(commOpen.FileName) = True Then
-                        ' Splits at the last backslash: "C:\Data\books.mdb" gives "C:\Data" and
-                        ' "books.mdb".
-                        path.Text = commOpen.FileName.Substring(0, commOpen.FileName.LastIndexOf("\"))
-                        FileName.Text = commOpen.FileName.Substring(commOpen.FileName.LastIndexOf("\") + 1)
+                        ' Splits at the last "\" or "/": "C:\Data\books.mdb" gives "C:\Data" and
+                        ' "books.mdb", and "/data/books.mdb" gives "/data" and "books.mdb".
+                        path.Text = commOpen.FileName.Substring(0, commOpen.FileName.LastIndexOfAny("\/".ToCharArray()))
+                        FileName.Text = commOpen.FileName.Substring(commOpen.FileName.LastIndexOfAny("\/".ToCharArray()) + 1)
                     Else
                         CMsgBox("שם הקובץ לא חוקי")
                     End If

@@ -11,10 +11,10 @@ Public Class frmMainNew
             Dim i As Integer
             If TabControl1.TabPages.Count <= 0 Then Exit Sub
             ' This assumes that tab i belongs to MDI child i. Tabs and child forms must be created
-            ' in the same order for the selected tab to focus the matching window.
+            ' in the same order for the selected tab to activate the matching window.
             For i = 0 To Me.MdiChildren.Length - 1
                 If i = TabControl1.SelectedIndex Then
-                    Me.MdiChildren(i).Focus()
+                    Me.MdiChildren(i).Activate()
                     Exit For
                 End If
             Next

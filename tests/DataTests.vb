@@ -15,8 +15,13 @@ Public Class DataTests
                    AddBook("Beta", "S2", "12")
                    list.cmdRefresh.PerformClick()
                    Assert.Equal(2, list.DataGridView1.RowCount)
+                   list.DataGridView1.Sort(list.DataGridView1.Columns("title"), ComponentModel.ListSortDirection.Descending)
+                   Assert.Equal("Beta", list.DataGridView1.Rows(0).Cells("title").Value)
                    list.cmdAdd.PerformClick()
                    Assert.Equal("", Ui.Child(Of frmAddBooksData)().Barcode1.Text)
+                   ' The first tab brings the list forward again.
+                   MainForm.TabControl1.SelectedIndex = 0
+                   Assert.Same(list, MainForm.ActiveMdiChild)
                End Sub)
     End Sub
 
@@ -149,6 +154,7 @@ Public Class DataTests
         Ui.Run(Sub()
                    Ui.Start()
                    AddBook("Alpha", "S1", "11")
+                   ExecuteData("insert into DataReader (RFN) VALUES ('Dana')", "")
                    Ui.Type("12")
                    MainForm.MenuDelete.PerformClick()
                    Assert.Equal("הפעולה בוטלה", Ui.Messages.Last())
@@ -161,6 +167,13 @@ Public Class DataTests
                    Assert.Equal(2, backups.Length)
                    Assert.Contains(backups, Function(b) IO.Path.GetFileName(b) = "backup_" & Format(Now, "MM_yyyy") & ".mdb")
                    Assert.Equal(1, Ui.Rows("select * from " & "DataTbl", "gb/" & IO.Path.GetFileName(backups(0))).Rows.Count)
+                   ' The readers go too, and an import into the emptied database still fills the upgrade columns.
+                   Assert.Equal(0, Ui.Rows("select * from DataReader").Rows.Count)
+                   CustName1 = "Library"
+                   IO.File.WriteAllText(Ui.Folder & "/barcode1.txt", "TI:Book" & vbCrLf & "CBR:5001" & vbCrLf & "@@:" & vbCrLf, Text.Encoding.Unicode)
+                   ReadSapirBooks(Ui.Folder & "/barcode1.txt", False)
+                   Dim book As DataRow = Ui.Rows("select * from DataTbl").Rows(0)
+                   Assert.Equal({"Book", "Library", ""}, {book("Title"), book("custName"), book("color")})
                End Sub)
     End Sub
 

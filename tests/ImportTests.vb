@@ -29,12 +29,12 @@ Public Class ImportTests
         Ui.Run(Sub()
                    Ui.Start()
                    ExecuteData("insert into colors (val, picPath) VALUES ('A1', '" & WriteFile("red.png", "red", System.Text.Encoding.ASCII) & "')", cnConfString)
-                   Ui.FilesToOpen.Enqueue(WriteFile("barcode1.txt", Tagged("TI:Book One", "AU:Writer", "CA:?AB?CD?", "CN1:?12?", "SN:1234", "CNC:2",
+                   Ui.FilesToOpen.Enqueue(WriteFile("barcode1.txt", Tagged("TI:Book One", "AU:Writer", "CA:?אב?גד?", "CN1:?12?", "SN:1234", "CNC:2",
                        "CLO:A1", "CBR:5001", "@@:", "TI:Book Two", "CA:813", "CLO:B7", "CBR:5002", "@@:"), System.Text.Encoding.Unicode))
                    PrintFirstType()
                    MainForm.MenuBooks_Click(MainForm, EventArgs.Empty)
                    Dim first As DataRow = Book(0)
-                   Assert.Equal({"Book One", "DCBA", "12", "5001", ""}, {first("Title"), first("Category1"), first("Category2"), first("Barcode1"), first("Barcode2")})
+                   Assert.Equal({"Book One", "דגבא", "12", "5001", ""}, {first("Title"), first("Category1"), first("Category2"), first("Barcode1"), first("Barcode2")})
                    Assert.Equal("red", Text(first("pic")))
                    Assert.Equal(25, Image.FromStream(New IO.MemoryStream(CType(first("barcodePic"), Byte()))).Height)
                    Assert.NotEqual(CType(first("barcodePic"), Byte()), CType(first("BarcodePic2"), Byte()))
@@ -70,13 +70,13 @@ Public Class ImportTests
                    ExecuteData("insert into colors (val, picPath) VALUES ('ST', '" & WriteFile("st.png", "subtype", System.Text.Encoding.ASCII) & "')", cnConfString)
                    ExecuteData("insert into colors (val, picPath) VALUES ('blue', '" & WriteFile("blue.png", "blue", System.Text.Encoding.ASCII) & "')", cnConfString)
                    Dim fields As String() = {"title", "author", "itemNo", "cutter", "CN1", "dewey", "copyNo", "copyLocation", "copyClass", "barcode", "materialType", "issueNumber", "issueDescription", "copyVolume", "SubType", "color"}
-                   Dim values As String() = {"Sefer", "Mehaber", "77", "?CU?", "c1", "813", "3", "L", "CC", "9001", "book", "n1", "d1", "v2", "ST", "blue"}
+                   Dim values As String() = {"Sefer", "Mehaber", "77", "?כהן", "c1", "813", "3", "L", "CC", "9001", "book", "n1", "d1", "v2", "ST", "blue"}
                    Dim file As String = WriteFile("barcode1.xml", "<root><CopyData>" & String.Concat(fields.Select(Function(f, i) "<" & f & ">" & values(i) & "</" & f & ">")) & "</CopyData></root>", System.Text.Encoding.UTF8)
                    Ui.FilesToOpen.Enqueue(file)
                    PrintFirstType()
                    MainForm.MenuBooks_Click(MainForm, EventArgs.Empty)
                    Dim row As DataRow = Book(0)
-                   Assert.Equal({"Sefer", "77", "CU", "9001", "ST", "v2", "blue", "n1"}, {row("Title"), row("SerialNum"), row("Category1"), row("Barcode1"), row("VolNum"), row("CVO"), row("color"), row("ISNO")})
+                   Assert.Equal({"Sefer", "77", "כהן", "9001", "ST", "v2", "blue", "n1"}, {row("Title"), row("SerialNum"), row("Category1"), row("Barcode1"), row("VolNum"), row("CVO"), row("color"), row("ISNO")})
                    Assert.Equal("subtype", Text(row("pic")))
                    ColorField = "TY"
                    ReadSapirBooksXML(file, False)
@@ -196,10 +196,13 @@ Public Class ImportTests
                    Dim readers As DataTable = Ui.Rows("select * from DataReader order by LineID")
                    Assert.Equal(2, readers.Rows.Count)
                    Dim dana As DataRow = readers.Rows(0)
-                   Assert.Equal({"Dana Cohen", "Cohen Dana", "Herzl 12", "note", "777"}, {dana("BARC"), dana("BARC1"), dana("RADR"), dana("RREM"), dana("RID")})
+                   Assert.Equal({"Dana Cohen", "Cohen Dana", "Herzl 12", "12", "note", "777"}, {dana("BARC"), dana("BARC1"), dana("RADR"), dana("RHN"), dana("RREM"), dana("RID")})
                    Assert.False(IsDBNull(dana("barcodePic")))
                    Assert.Equal(2, Ui.Child(Of FrmReadersData)().DataGridView1.RowCount)
                    Assert.Contains("BARC=Avi Levi", Ui.Reports.Single())
+                   ' A second import leaves only its own readers.
+                   ReadSapirReader(WriteFile("barcode2.txt", Tagged("RFN:Rina", "RID:779", "@@:"), System.Text.Encoding.Unicode))
+                   Assert.Equal("Rina", Ui.Rows("select * from DataReader").Rows.Cast(Of DataRow).Single()("RFN"))
                End Sub)
     End Sub
 
@@ -210,7 +213,7 @@ Public Class ImportTests
                    MangProg = "alma"
                    AlmaAPIkey = "KEY"
                    ExecuteData("insert into DataTbl (Title, Barcode1) VALUES ('Old', '1')", "")
-                   WriteFile("alma_items.xml", "<items><item><title>Sefer</title><author>Mehaber</author><call_number>813 AB CD</call_number><barcode>5001</barcode><internal_note_2>red</internal_note_2></item></items>", System.Text.Encoding.UTF8)
+                   WriteFile("alma_items.xml", "<items><item><title>Sefer</title><author>Mehaber</author><call_number>ילדים 823 רול</call_number><barcode>5001</barcode><internal_note_2>red</internal_note_2></item></items>", System.Text.Encoding.UTF8)
                    Dim file As String = WriteFile("barcode.xml", "<rows><r><title>From File</title><author>A</author><call_number>900 X</call_number><barcode>6001</barcode><internal_note_2>n</internal_note_2><title_abcnph>From File</title_abcnph></r></rows>", System.Text.Encoding.UTF8)
                    Dim asked As String = ""
                    Ui.Answer(Of frmAlmaBooksQ)(Sub(f)
@@ -238,7 +241,7 @@ Public Class ImportTests
                    Assert.Equal({"תקלה בחיפוש/ברקוד לא נמצא", "ברקוד לא נמצא"}, Ui.Messages.Where(Function(m) m.Contains("ברקוד")))
                    Dim rows As DataTable = Ui.Rows("select * from DataTbl order by LineID")
                    Assert.Equal({"5001", "6001"}, rows.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Barcode1"))))
-                   Assert.Equal({"Sefer", "*5001*", "813 AB CD", "red", "813", "AB", "CD"}, {rows.Rows(0)("Title"), rows.Rows(0)("Barcode2"), rows.Rows(0)("Category1"), rows.Rows(0)("Category2"), rows.Rows(0)("Line1"), rows.Rows(0)("Line2"), rows.Rows(0)("Line3")})
+                   Assert.Equal({"Sefer", "*5001*", "ילדים 823 רול", "red", "ילדים", "823", "רול"}, {rows.Rows(0)("Title"), rows.Rows(0)("Barcode2"), rows.Rows(0)("Category1"), rows.Rows(0)("Category2"), rows.Rows(0)("Line1"), rows.Rows(0)("Line2"), rows.Rows(0)("Line3")})
                    Assert.Contains("Title=From File", Ui.Reports.Single())
                End Sub)
     End Sub

@@ -10,14 +10,22 @@ Public Class SettingsTests
                                                  f.txtDefaultQty.Text = "0"
                                                  f.Prinoren410GavNumYes.Checked = True
                                                  f.PersonalYes.Checked = True
+                                                 Ui.FilesToOpen.Enqueue(Ui.Folder & "/other/books.mdb")
+                                                 f.cmsOpenFile.PerformClick()
                                                  f.cmdOk.PerformClick()
                                              End Sub)
+                   IO.Directory.CreateDirectory(Ui.Folder & "/other")
+                   IO.File.Delete(Ui.Folder & "/other/books.mdb")
+                   Ui.NewDatabase(Ui.Folder & "/other/books.mdb")
+                   ExecuteData("insert into DataTbl (Title) VALUES ('Chosen')", "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Ui.Folder & "/other/books.mdb")
                    MainForm.menuEditconf.PerformClick()
                    ' Main reads Conf.DAT line by line: folder, file, backups, counter, -, printer,
                    ' name 1, 410 numbering, name 2, quantity, personal layouts.
                    Dim lines As String() = IO.File.ReadAllLines(Ui.Folder & "/Conf.DAT")
-                   Assert.Equal({Ui.Folder, "prinoren.mdb", Ui.Folder & "\gb", "0", "", "Labels", "Library", "yes", "Branch", "1", "yes"}, lines)
+                   Assert.Equal({Ui.Folder & "/other", "books.mdb", Ui.Folder & "\gb", "0", "", "Labels", "Library", "yes", "Branch", "1", "yes"}, lines)
                    Assert.Equal("yes", y_n)
+                   MainForm.MenuDataList.PerformClick()
+                   Assert.Equal("Chosen", Ui.Child(Of FrmBooksData)().DataGridView1.Rows(0).Cells("title").Value)
                End Sub)
     End Sub
 
