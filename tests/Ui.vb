@@ -35,9 +35,10 @@ Public Module Ui
                          Catch ex As Exception
                              failure = ex
                          Finally
-                             ' Closed dialogs are disposed here: Mono's finalizer cannot dispose a form.
-                             For Each f As Form In handled
-                                 If Not f.Visible Then f.Dispose()
+                             ' Every form that the test opened, shown or answered, is disposed here on the window
+                             ' thread: Mono's finalizer cannot dispose a form.
+                             For Each f As Form In Application.OpenForms.Cast(Of Form)().Concat(handled).ToList()
+                                 f.Dispose()
                              Next
                              done.Set()
                          End Try
@@ -92,12 +93,6 @@ Public Module Ui
     ''' settings: the settings, the upgrades, prinorenConf.mdb and the main window.
     ''' </summary>
     Public Sub Start()
-        If MainForm IsNot Nothing Then
-            For Each child As Form In MainForm.MdiChildren
-                child.Close()
-            Next
-            MainForm.Dispose()
-        End If
         answers.Clear()
         handled.Clear()
         FilesToOpen.Clear()
