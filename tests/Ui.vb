@@ -125,6 +125,8 @@ Public Module Ui
         cnString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & dbPath & "\" & dbFileName & ";Jet OLEDB:Database Password=YOUR_DB_PASSWORD;Persist Security Info=False"
         cnConfString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & dbConfPath & "\" & dbConfFileName & ";Jet OLEDB:Database Password=YOUR_DB_PASSWORD;Persist Security Info=False"
         load_tavitconf()
+        ' The open-file dialogs start here, not in the folder that Mono remembers from an earlier run, which may be gone.
+        HASAVAPathFile = Folder
         LoadJobArr()
         LoadJobArrR()
         DB_UPDS()
