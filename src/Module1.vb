@@ -467,6 +467,7 @@ Module Module1
 
 
                 If da_seedata.Tables(0).Rows.Count <= 0 Then
+                    SetDefaultSystemPrinter(DefaultPrinterNameStr)
                     CMsgBox("לא נמצאו שורות להדפסה")
                     seedata.Dispose()
                     da_seedata.Dispose()
@@ -588,6 +589,8 @@ Module Module1
 
 
                 If da_seedata.Tables("SeeDataTbl").Rows.Count <= 0 Then
+                    SetDefaultSystemPrinter(DefaultPrinterNameStr)
+                    ExecuteData("delete * from DataTbl where sortNum=0", "")
                     CMsgBox("לא נמצאו שורות להדפסה")
                     seedata.Dispose()
                     da_seedata.Dispose()
@@ -598,6 +601,7 @@ Module Module1
                     txtFileStr = Application.StartupPath & "\Personal\" & getdet(0)
                     If System.IO.File.Exists(txtFileStr) = False Then
                         SetDefaultSystemPrinter(DefaultPrinterNameStr)
+                        ExecuteData("delete * from DataTbl where sortNum=0", "")
                         CMsgBox("לא ניתן לטעון את הקובץ" & vbCrLf & txtFileStr)
                         Exit Sub
                     End If
@@ -957,8 +961,8 @@ Module Module1
     End Function
     '***********************************************************************
     Public Sub AddBlankRow()
+        Dim myConnection As OleDbConnection = Nothing
         Try
-            Dim myConnection As OleDbConnection
             Dim myCommand As OleDbCommandBuilder
             Dim strSelect As String
             Dim da_datatbl As OleDbDataAdapter
@@ -1007,6 +1011,7 @@ Module Module1
             myConnection.Close()
 
         Catch ex As Exception
+            If myConnection IsNot Nothing Then myConnection.Close()
             CMsgBox("התקלה הבאה אירעה" & vbCrLf & ex.Message)
         End Try
     End Sub

@@ -66,25 +66,31 @@ Public Class frmAddColor
 
 
         Dim myConnection As OleDb.OleDbConnection = New OleDb.OleDbConnection
-        Dim myDataset As DataSet = New DataSet
-        myConnection.ConnectionString = cnConfString
-        myConnection.Open()
-        Dim mySelectQuery As String = "SELECT * FROM colors"
-        Dim myDataAdapter As OleDbDataAdapter = New OleDbDataAdapter(mySelectQuery, myConnection)
-        myDataAdapter.Fill(myDataset, "colors")
+        Try
+            Dim myDataset As DataSet = New DataSet
+            myConnection.ConnectionString = cnConfString
+            myConnection.Open()
+            Dim mySelectQuery As String = "SELECT * FROM colors"
+            Dim myDataAdapter As OleDbDataAdapter = New OleDbDataAdapter(mySelectQuery, myConnection)
+            myDataAdapter.Fill(myDataset, "colors")
 
-        ' The builder attaches itself to the adapter and generates the INSERT that Update needs.
-        ' It must exist before Update runs.
-        Dim mycb As OleDbCommandBuilder = New OleDbCommandBuilder(myDataAdapter)
+            ' The builder attaches itself to the adapter and generates the INSERT that Update needs.
+            ' It must exist before Update runs.
+            Dim mycb As OleDbCommandBuilder = New OleDbCommandBuilder(myDataAdapter)
 
-        Dim row As DataRow = myDataset.Tables("colors").NewRow()
-        row("val") = val.Text
-        row("picPath") = picPath.Text
+            Dim row As DataRow = myDataset.Tables("colors").NewRow()
+            row("val") = val.Text
+            row("picPath") = picPath.Text
 
-        myDataset.Tables("colors").Rows.Add(row)
-        ' Only the newly added row is pending, so Update sends just one INSERT.
-        myDataAdapter.Update(myDataset, "colors")
-        myConnection.Close()
+            myDataset.Tables("colors").Rows.Add(row)
+            ' Only the newly added row is pending, so Update sends just one INSERT.
+            myDataAdapter.Update(myDataset, "colors")
+            myConnection.Close()
+        Catch ex As Exception
+            myConnection.Close()
+            CMsgBox("התקלה הבאה אירעה" & vbCrLf & ex.Message)
+            Exit Sub
+        End Try
 
         Me.Cursor = Cursors.WaitCursor
         MyFlashBox("הנתונים נשמרו", 1000)

@@ -28,7 +28,7 @@ Friend Class frmChosseJobFile
         If lstJobs.Text <> "" Then
             If todo = "set" Then
             ElseIf todo = "get" Then
-                If Qty.Text = "" Then Qty.Text = DefaultQty
+                If Not IsNumeric(Qty.Text) Then Qty.Text = DefaultQty
                 If CInt(Qty.Text) = 0 Then Qty.Text = DefaultQty
                 ' Any blank labels to skip force a single copy, whatever quantity was typed.
                 If CLng(BlankQty.Text) > 0 Then
@@ -55,7 +55,7 @@ Friend Class frmChosseJobFile
         If Asc(e.KeyChar) = 13 Then
             If lstJobs.Text <> "" Then
 
-                If Qty.Text = "" Then Qty.Text = DefaultQty
+                If Not IsNumeric(Qty.Text) Then Qty.Text = DefaultQty
                 If CInt(Qty.Text) = 0 Then Qty.Text = DefaultQty
                 If CLng(BlankQty.Text) > 0 Then
                     Qty.Text = 1

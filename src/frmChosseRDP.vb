@@ -123,6 +123,7 @@ Friend Class frmChosseRDP
             Me.DialogResult = Windows.Forms.DialogResult.OK
             Me.Close()
         End If
+        frmChosseJobFile.Dispose()
         lstJobs.Enabled = True
     End Sub
 

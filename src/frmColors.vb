@@ -51,7 +51,14 @@ Friend Class frmColors
             BindingNavigator1.BindingSource = bsItem
             ' Set before binding so only the three designer columns appear.
             DataGridView1.AutoGenerateColumns = False
+            Dim shown As BindingSource = DataGridView1.DataSource
             DataGridView1.DataSource = bsItem
+            ' The pictures of the list just replaced are let go, with their files.
+            If shown IsNot Nothing Then
+                For Each r As DataRow In CType(shown.DataSource, DataTable).Rows
+                    If Not IsDBNull(r("pic")) Then CType(r("pic"), Image).Dispose()
+                Next
+            End If
         Catch ex As Exception
             CMsgBox("התקלה הבאה אירעה" & ControlChars.CrLf & ex.Message)
         End Try
@@ -87,6 +94,7 @@ Friend Class frmColors
                     f.PictureBox1.Image = Image.FromFile(f.picPath.Text)
                 End If
                 f.ShowDialog()
+                If f.PictureBox1.Image IsNot Nothing Then f.PictureBox1.Image.Dispose()
                 ' The reload makes a new BindingSource, so any active filter is dropped.
                 Call subrefresh()
             ElseIf GridAction = CellDoubleClickAction.GetRec Then

@@ -88,6 +88,7 @@ Friend Class frmEditColor
 				If commOpen.FileName <> "" Then
 					If FileExists(commOpen.FileName) Then
 						picPath.Text = commOpen.FileName
+						If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
 						PictureBox1.Image = Image.FromFile(picPath.Text)
 					Else
 						CMsgBox("שם הקובץ לא חוקי")
@@ -105,6 +106,7 @@ Friend Class frmEditColor
 		Dim fy As New frmInputBox
 		fy.Label1.Text = "הקש 1234 לאישור"
 		fy.ShowDialog()
+		fy.Dispose()
 		If y_n = "1234" Then
 			ExecuteData("delete * from colors WHERE val='" & Replace(orgVal, "'", "''") & "'", cnConfString)
 			IMsgBox("הפעולה הסתיימה")

@@ -188,9 +188,9 @@ Friend Class frmEditConfig
             rezf = "Collection"
         End If
 
-        ' The KeyPress filter and MaxLength 2 keep this field to 0-99. An empty field or zero
-        ' becomes 5, so "" gives 5, "00" gives 5 and "12" gives 12.
-        If txtSortCode.Text = "" Then
+        ' The KeyPress filter and MaxLength 2 keep typing to 0-99. An empty or pasted non-numeric
+        ' field or zero becomes 5, so "" gives 5, "00" gives 5 and "12" gives 12.
+        If Not IsNumeric(txtSortCode.Text) Then
             txtSortCode.Text = "5"
         End If
         If (CInt(txtSortCode.Text) <= 0) Then
@@ -208,8 +208,8 @@ Friend Class frmEditConfig
         SortCode = CInt(txtSortCode.Text)
         ColorField = rezf
 
-        ' An empty field or zero becomes 1, so the stored length is never below 1.
-        If (txtColorValLength.Text = "") Then
+        ' An empty or non-numeric field or zero becomes 1, so the stored length is never below 1.
+        If Not IsNumeric(txtColorValLength.Text) Then
             txtColorValLength.Text = "1"
         End If
         If (CInt(txtColorValLength.Text) <= 0) Then
@@ -411,7 +411,8 @@ Friend Class frmEditConfig
         frm.ShowDialog()
         ' frmInputBox hands back its text through the shared y_n, which is why y_n is cleared
         ' before each box.
-        If y_n = "MAINTENANCE_PASSWORD" Then
+        ' The maintenance password is a setting in CyteVik.exe.config.
+        If y_n = Configuration.ConfigurationManager.OpenExeConfiguration(Application.StartupPath & "\CyteVik.exe").AppSettings.Settings("MaintenancePassword").Value Then
             y_n = ""
             Dim frmb As New frmInputBox
             frmb.Label1.Text = "עלמא API KEY"

@@ -471,8 +471,8 @@ Public Class frmMainNew
     End Sub
 
     Public Sub addaaa(ByVal i As Integer)
+        Dim cn1 As New OleDbConnection
         Try
-            Dim cn1 As New OleDbConnection
             Dim da1 As OleDbDataAdapter
             Dim ds1 As New DataSet
             cn1.ConnectionString = cnString
@@ -513,6 +513,7 @@ Public Class frmMainNew
             cn1.Close()
 
         Catch ex As Exception
+            cn1.Close()
             CMsgBox("התקלה הבאה אירעה" & vbCrLf & ex.Message)
         End Try
 

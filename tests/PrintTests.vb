@@ -82,6 +82,7 @@ Public Class PrintTests
                    Dim layouts As Integer
                    Ui.Answer(Of frmChosseJobFile)(Sub(f)
                                                       layouts = f.lstJobs.Items.Count
+                                                      f.Qty.Text = "ab"
                                                       f.lstJobs.SelectedIndex = 0
                                                   End Sub)
                    Dim list As FrmBooksData = BooksList()
@@ -91,6 +92,8 @@ Public Class PrintTests
                    Assert.Contains("mine.RPT", report.Split({vbCrLf}, StringSplitOptions.None)(0))
                    Assert.Contains("lblHead: Library", report)
                    Assert.Contains("lblHead2: Branch", report)
+                   ' Letters in the quantity give the default quantity.
+                   Assert.Equal("1", getdet(2))
                    Ui.Answer(Of frmChosseJobFile)(Sub(f)
                                                       IO.File.Delete(Ui.Folder & "/Personal/mine.RPT")
                                                       f.lstJobs.SelectedIndex = 0

@@ -36,6 +36,7 @@ Public Class SettingsTests
                    Ui.Answer(Of frmEditConfig)(Sub(f)
                                                    f.MangProgTop.Checked = True
                                                    f.txtSortCode.Text = "0"
+                                                   f.txtColorValLength.Text = "ab"
                                                    f.cmdYes.PerformClick()
                                                End Sub)
                    MainForm.menuEditconf1.PerformClick()
@@ -46,6 +47,7 @@ Public Class SettingsTests
                    Assert.Equal("brc", ExtFileBooks)
                    Assert.Equal(5, SortCode)
                    Assert.Equal("Collection", ColorField)
+                   Assert.Equal(1, ColorValLength)
                End Sub)
     End Sub
 
@@ -95,11 +97,14 @@ Public Class SettingsTests
                    colours.cmdAdd.PerformClick()
                    Assert.Equal({"נא לבחור תמונה", "הנתונים נשמרו", "רשומה כבר קיימת"}, Ui.Messages)
                    Assert.Equal(1, colours.DataGridView1.RowCount)
-                   Assert.IsType(Of Bitmap)(colours.DataGridView1.Rows(0).Cells("pic").Value)
+                   Dim shown As Image = colours.DataGridView1.Rows(0).Cells("pic").Value
+                   Assert.IsType(Of Bitmap)(shown)
                    Ui.Type("Q")
                    colours.cmdFilter.PerformClick()
                    Assert.Equal(0, colours.DataGridView1.RowCount)
                    colours.subrefresh()
+                   ' A refresh lets the pictures that it replaces go.
+                   Assert.Throws(Of ArgumentException)(Function() shown.Width)
                    Ui.Answer(Of frmEditColor)(Sub(f)
                                                   f.val.Text = "RED"
                                                   f.cmdOk.PerformClick()
