@@ -12,8 +12,8 @@ Module ModuleBooksAlef
         End Try
     End Sub
     Sub Save_Rec()
+        Dim mycnn As New OleDb.OleDbConnection
         Try
-            Dim mycnn As New OleDb.OleDbConnection
             Dim ds As New DataSet
             mycnn.ConnectionString = cnString
             mycnn.Open()
@@ -108,22 +108,24 @@ Module ModuleBooksAlef
 
             mycnn.Close()
         Catch ex As Exception
+            mycnn.Close()
             CMsgBox("התקלה הבאה אירעה" & vbCrLf & ex.Message)
         End Try
     End Sub
 
     Public Sub ReadAlefBooks(ByVal fileName As String)
+        Dim sr As IO.StreamReader = Nothing
         Try
             ' If DeleteDateTable returns False, the file is never opened.
             If Not DeleteDateTable() Then Exit Sub
-            Dim sr As New IO.StreamReader(fileName, System.Text.Encoding.UTF8)
-            init_rec()
+            sr = New IO.StreamReader(fileName, System.Text.Encoding.UTF8)
             Dim sa As String
             Do
                 sa = sr.ReadLine()
                 ' Len of Nothing is 0, so end of file and the first blank line both end the
                 ' import.
                 If Len(sa) = 0 Then Exit Do
+                init_rec()
                 Dim j As Integer = 1
                 Dim s As String = ""
                 Dim i As Integer = 1
@@ -155,6 +157,7 @@ Module ModuleBooksAlef
             sr.Close()
             MyFlashBox("הנתונים נשמרו", 1000)
         Catch ex As Exception
+            If sr IsNot Nothing Then sr.Close()
             CMsgBox("התקלה הבאה אירעה" & vbCrLf & ex.Message)
         End Try
     End Sub

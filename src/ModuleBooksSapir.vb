@@ -51,8 +51,8 @@ Module ModuleBooksSapir
     ''' failing record is reported and the caller goes on to the next one.
     ''' </summary>
     Public Sub Save_Rec(ByVal russit As Boolean)
+        Dim con1 As OleDbConnection = Nothing
         Try
-            Dim con1 As OleDbConnection
             Dim da As OleDbDataAdapter
             Dim scb As OleDbCommandBuilder
             Dim ds As DataSet
@@ -304,6 +304,7 @@ Module ModuleBooksSapir
 
 
         Catch ex As Exception
+            If con1 IsNot Nothing Then con1.Close()
             CMsgBox("התקלה הבאה אירעה" & vbCrLf & ex.Message)
         End Try
     End Sub
@@ -421,6 +422,7 @@ Module ModuleBooksSapir
     ''' matched to fields by exact, case-sensitive name. Columns with other names are ignored.
     ''' </summary>
     Public Sub ReadSapirBooksXML(ByVal fileName As String, ByVal russit As Boolean)
+        Dim fs As FileStream = Nothing
         Try
 
 
@@ -452,7 +454,7 @@ Module ModuleBooksSapir
             myDataTable.Columns.Add("SubType", GetType(System.String))
             myDataTable.Columns.Add("color", GetType(System.String))
             myDataSet.Tables.Add(myDataTable)
-            Dim fs As New FileStream(fileNamesub, FileMode.Open)
+            fs = New FileStream(fileNamesub, FileMode.Open)
             Dim xmlSettings As New XmlReaderSettings()
             ' DTDs are skipped and no external resources are fetched while reading.
             xmlSettings.DtdProcessing = DtdProcessing.Ignore
@@ -474,34 +476,34 @@ Module ModuleBooksSapir
                     For myColumnIndex = 0 To myDataSet.Tables(0).Columns.Count() - 1
                         myProductName = myDataSet.Tables(0).Columns.Item(myColumnIndex).ToString()
                         If myProductName = "title" Then
-                            TI = myDataSet.Tables(0).Rows(i1)(myColumnIndex)
+                            TI = myDataSet.Tables(0).Rows(i1)(myColumnIndex).ToString
                         ElseIf myProductName = "author" Then
-                            AU = myDataSet.Tables(0).Rows(i1)(myColumnIndex)
+                            AU = myDataSet.Tables(0).Rows(i1)(myColumnIndex).ToString
                         ElseIf myProductName = "itemNo" Then
-                            SN = myDataSet.Tables(0).Rows(i1)(myColumnIndex)
+                            SN = myDataSet.Tables(0).Rows(i1)(myColumnIndex).ToString
                         ElseIf myProductName = "cutter" Then
-                            CA = myDataSet.Tables(0).Rows(i1)(myColumnIndex)
+                            CA = myDataSet.Tables(0).Rows(i1)(myColumnIndex).ToString
                         ElseIf myProductName = "CN1" Then
-                            CN1 = myDataSet.Tables(0).Rows(i1)(myColumnIndex)
+                            CN1 = myDataSet.Tables(0).Rows(i1)(myColumnIndex).ToString
                         ElseIf myProductName = "dewey" Then
-                            CN = myDataSet.Tables(0).Rows(i1)(myColumnIndex)
+                            CN = myDataSet.Tables(0).Rows(i1)(myColumnIndex).ToString
                         ElseIf myProductName = "copyNo" Then
-                            CNC = myDataSet.Tables(0).Rows(i1)(myColumnIndex)
+                            CNC = myDataSet.Tables(0).Rows(i1)(myColumnIndex).ToString
                         ElseIf myProductName = "copyLocation" Then
-                            CLO = myDataSet.Tables(0).Rows(i1)(myColumnIndex)
+                            CLO = myDataSet.Tables(0).Rows(i1)(myColumnIndex).ToString
                         ElseIf myProductName = "copyClass" Then
-                            CCL = myDataSet.Tables(0).Rows(i1)(myColumnIndex)
+                            CCL = myDataSet.Tables(0).Rows(i1)(myColumnIndex).ToString
                         ElseIf myProductName = "barcode" Then
-                            CBR = myDataSet.Tables(0).Rows(i1)(myColumnIndex)
+                            CBR = myDataSet.Tables(0).Rows(i1)(myColumnIndex).ToString
                         ElseIf myProductName = "materialType" Then
-                            TY = myDataSet.Tables(0).Rows(i1)(myColumnIndex)
+                            TY = myDataSet.Tables(0).Rows(i1)(myColumnIndex).ToString
 
                         ElseIf myProductName = "issueNumber" Then
-                            ISNO = myDataSet.Tables(0).Rows(i1)(myColumnIndex)
+                            ISNO = myDataSet.Tables(0).Rows(i1)(myColumnIndex).ToString
                         ElseIf myProductName = "issueDescription" Then
-                            ISDS = myDataSet.Tables(0).Rows(i1)(myColumnIndex)
+                            ISDS = myDataSet.Tables(0).Rows(i1)(myColumnIndex).ToString
                         ElseIf myProductName = "copyVolume" Then
-                            CVO = myDataSet.Tables(0).Rows(i1)(myColumnIndex)
+                            CVO = myDataSet.Tables(0).Rows(i1)(myColumnIndex).ToString
                         ElseIf myProductName = "SubType" Then
                             VolNum = myDataSet.Tables(0).Rows(i1)(myColumnIndex).ToString
                         ElseIf myProductName = "color" Then
@@ -515,6 +517,7 @@ Module ModuleBooksSapir
             End If
             MyFlashBox("הנתונים נשמרו", 1000)
         Catch ex As Exception
+            If fs IsNot Nothing Then fs.Close()
             CMsgBox("התקלה הבאה אירעה" & vbCrLf & ex.Message)
         End Try
     End Sub

@@ -52,9 +52,9 @@ Module ModuleBooksTop
     ''' INSERT from the select. Any error is shown and the caller goes on with the next record.
     ''' </summary>
     Sub Save_Rec()
+        Dim cnTemp As New OleDbConnection
         Try
 
-            Dim cnTemp As New OleDbConnection
             Dim ds As New DataSet
             Dim da As OleDbDataAdapter
             Dim cmdb As OleDbCommandBuilder
@@ -183,6 +183,7 @@ Module ModuleBooksTop
             da.Update(ds, "DataTbl")
             cnTemp.Close()
         Catch ex As Exception
+            cnTemp.Close()
             Share_Module.CMsgBox("התקלה הבאה אירעה" & vbCrLf & ex.Message)
         End Try
     End Sub
@@ -232,11 +233,11 @@ Module ModuleBooksTop
                     ' ends the import.
                     barcode = d1.Rows(i)(0).ToString.PadLeft(6, "0") & d1.Rows(i)(1).ToString.PadLeft(3, "0")
                     If barcode = "000000000" Then Exit For
-                    SN = d1.Rows(i)(0)
+                    SN = d1.Rows(i)(0).ToString
                     ' Only a five-character serial gets a leading zero; other lengths are kept as
                     ' read.
                     If Len(SN) = 5 Then SN = "0" & SN
-                    CopyNum = d1.Rows(i)(1)
+                    CopyNum = d1.Rows(i)(1).ToString
                     TI = cutEndSpaceLeft(cutEndSpaceRight(d1.Rows(i)(2).ToString, " "), " ")
                     AU = cutEndSpaceLeft(cutEndSpaceRight(d1.Rows(i)(3).ToString, " "), " ")
                     SortCode = cutEndSpaceLeft(cutEndSpaceRight(d1.Rows(i)(4).ToString, " "), " ")

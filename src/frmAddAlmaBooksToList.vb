@@ -116,9 +116,9 @@ Public Class frmAddAlmaBooksToList
 
     Public Sub addBook(ByVal barcodeStr As String, ByVal title As String, ByVal author As String, ByVal call_number As String, ByVal internal_note_2 As String)
 
+        Dim cnn As New OleDbConnection
         Try
             ' add title to DataGrid
-            Dim cnn As New OleDbConnection
             Dim ds As New DataSet
             Dim sSQL As String
             Dim dtAdapt As OleDbDataAdapter
@@ -202,7 +202,7 @@ Public Class frmAddAlmaBooksToList
                 Dim c As Integer = 0
                 Dim cn As String = ""
                 For index = 1 To Len(call_number)
-
+                    cn = cn & Mid(call_number, index, 1)
                     c = c + 1
 
                 Next
@@ -311,6 +311,7 @@ Public Class frmAddAlmaBooksToList
             barcode.Focus()
             Call DataBind(lastSqlStr)
         Catch exp As Exception
+            cnn.Close()
             CMsgBox("התקלה הבאה אירעה" & vbCrLf & exp.Message)
         End Try
     End Sub

@@ -121,9 +121,9 @@ Public Class frmAddBooksData
         For i As Integer = 1 To HowMach
             Cursor = Cursors.WaitCursor
 
+            Dim cn As New System.Data.OleDb.OleDbConnection()
             Try
 
-                Dim cn As New System.Data.OleDb.OleDbConnection()
                 Dim ds As New DataSet()
                 Dim da As System.Data.OleDb.OleDbDataAdapter
                 Dim cb As System.Data.OleDb.OleDbCommandBuilder
@@ -204,6 +204,7 @@ Public Class frmAddBooksData
 
                 cn.Close()
             Catch ex As Exception
+                cn.Close()
                 Cursor = Cursors.Default
                 CMsgBox("התקלה הבאה אירעה" & vbCrLf & ex.Message)
                 ' Exiting here keeps the rows already saved. Barcode1 then shows the failed row's

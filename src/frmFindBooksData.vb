@@ -1,7 +1,7 @@
 Public Class frmFindBooksData
 
     Private Sub frmFindCourse_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-        Me.SerialNum.Focus()
+        Me.ActiveControl = Me.SerialNum
     End Sub
 
     Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click
@@ -21,7 +21,8 @@ Public Class frmFindBooksData
         ElseIf Author.Text <> "" Then
             getdet(0) = "Author like '%" & Replace(Author.Text, "'", "''") & "%'"
         ElseIf fromline.Text <> "" Then
-            ' Typing 10 and 25 gives "lineid>=10 and lineid<=25".
+            ' Typing 10 and 25 gives "lineid>=10 and lineid<=25"; an empty upper bound is the last line.
+            If toline.Text = "" Then toline.Text = "99999999"
             getdet(0) = "lineid>=" & CStr(Val(fromline.Text)) & " and lineid<=" & CStr(Val(toline.Text))
         Else
             Exit Sub

@@ -133,6 +133,7 @@ Public Class frmSeeBooksData
             frmEditMem.LineID = Num
             frmEditMem.databind()
             frmEditMem.ShowDialog()
+            frmEditMem.Dispose()
             ' Rereads the record after the dialog closes, so saved edits appear here.
             databind(Me.LineID)
 

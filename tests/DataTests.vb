@@ -50,6 +50,13 @@ Public Class DataTests
                                                   End Sub)
                    MainForm.MenuFindData.PerformClick()
                    Assert.Equal(2, Ui.Child(Of FrmBooksData)().DataGridView1.RowCount)
+                   ' The lower bound alone reaches the last line.
+                   Ui.Answer(Of frmFindBooksData)(Sub(f)
+                                                      f.fromline.Text = "1"
+                                                      f.cmdOk.PerformClick()
+                                                  End Sub)
+                   MainForm.MenuFindData.PerformClick()
+                   Assert.Equal(3, Ui.Child(Of FrmBooksData)().DataGridView1.RowCount)
                    Ui.Answer(Of frmFindBooksData)(Sub(f)
                                                       f.SerialNum.Text = "S3"
                                                       f.cmdOk.PerformClick()

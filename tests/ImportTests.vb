@@ -71,13 +71,15 @@ Public Class ImportTests
                    ExecuteData("insert into colors (val, picPath) VALUES ('blue', '" & WriteFile("blue.png", "blue", System.Text.Encoding.ASCII) & "')", cnConfString)
                    Dim fields As String() = {"title", "author", "itemNo", "cutter", "CN1", "dewey", "copyNo", "copyLocation", "copyClass", "barcode", "materialType", "issueNumber", "issueDescription", "copyVolume", "SubType", "color"}
                    Dim values As String() = {"Sefer", "Mehaber", "77", "?כהן", "c1", "813", "3", "L", "CC", "9001", "book", "n1", "d1", "v2", "ST", "blue"}
-                   Dim file As String = WriteFile("barcode1.xml", "<root><CopyData>" & String.Concat(fields.Select(Function(f, i) "<" & f & ">" & values(i) & "</" & f & ">")) & "</CopyData></root>", System.Text.Encoding.UTF8)
+                   Dim file As String = WriteFile("barcode1.xml", "<root><CopyData>" & String.Concat(fields.Select(Function(f, i) "<" & f & ">" & values(i) & "</" & f & ">")) & "</CopyData><CopyData><title>No Author</title><barcode>9002</barcode></CopyData></root>", System.Text.Encoding.UTF8)
                    Ui.FilesToOpen.Enqueue(file)
                    PrintFirstType()
                    MainForm.MenuBooks_Click(MainForm, EventArgs.Empty)
                    Dim row As DataRow = Book(0)
                    Assert.Equal({"Sefer", "77", "כהן", "9001", "ST", "v2", "blue", "n1"}, {row("Title"), row("SerialNum"), row("Category1"), row("Barcode1"), row("VolNum"), row("CVO"), row("color"), row("ISNO")})
                    Assert.Equal("subtype", Text(row("pic")))
+                   ' A record lacking elements is saved with them empty.
+                   Assert.Equal({"No Author", "", "9002"}, {Book(1)("Title"), Book(1)("Author"), Book(1)("Barcode1")})
                    ColorField = "TY"
                    ReadSapirBooksXML(file, False)
                    Assert.Equal("blue", Text(Book(0)("pic")))
@@ -177,11 +179,13 @@ Public Class ImportTests
                    fields(11) = "Title: sub"
                    fields(13) = "  813   AB  CD "
                    fields(17) = "02"
-                   Ui.FilesToOpen.Enqueue(WriteFile("barcodes_aleph_500_seq.dat", String.Concat(fields.Skip(1).Select(Function(f) f & "~~~")) & vbCrLf, System.Text.Encoding.UTF8))
+                   Ui.FilesToOpen.Enqueue(WriteFile("barcodes_aleph_500_seq.dat", String.Concat(fields.Skip(1).Select(Function(f) f & "~~~")) & vbCrLf & "000124~~~" & vbCrLf, System.Text.Encoding.UTF8))
                    PrintFirstType()
                    MainForm.MenuBooks_Click(MainForm, EventArgs.Empty)
                    Dim row As DataRow = Book(0)
                    Assert.Equal({"000123", "Title sub", "c. 3", "Vol. 2", "813 AB CD", "813", "AB", "CD", "f6"}, {row("Barcode1"), row("Title"), row("CopyNum"), row("VolNum"), row("Category1"), row("Line1"), row("Line2"), row("Line3"), row("Line5")})
+                   ' A shorter line keeps nothing of the line before it.
+                   Assert.Equal({"000124", "", "", ""}, {Book(1)("Barcode1"), Book(1)("Title"), Book(1)("Line1"), Book(1)("Line5")})
                End Sub)
     End Sub
 
@@ -230,6 +234,7 @@ Public Class ImportTests
                                                            f.cmdOk.PerformClick()
                                                            f.barcode.Text = "5001"
                                                            f.cmdOk.PerformClick()
+                                                           AlmaRemoveSymbols = False
                                                            Ui.FilesToOpen.Enqueue(file)
                                                            f.cmdReadFromFile.PerformClick()
                                                            Ui.DoubleClick(f.DataGridView1, 2)
@@ -242,6 +247,8 @@ Public Class ImportTests
                    Dim rows As DataTable = Ui.Rows("select * from DataTbl order by LineID")
                    Assert.Equal({"5001", "6001"}, rows.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Barcode1"))))
                    Assert.Equal({"Sefer", "*5001*", "ילדים 823 רול", "red", "ילדים", "823", "רול"}, {rows.Rows(0)("Title"), rows.Rows(0)("Barcode2"), rows.Rows(0)("Category1"), rows.Rows(0)("Category2"), rows.Rows(0)("Line1"), rows.Rows(0)("Line2"), rows.Rows(0)("Line3")})
+                   ' Without the removal of symbols the call number stays as it is.
+                   Assert.Equal("900 X", rows.Rows(1)("Category1"))
                    Assert.Contains("Title=From File", Ui.Reports.Single())
                End Sub)
     End Sub
