@@ -49,8 +49,9 @@ Friend Class FrmReadersData
     End Sub
     Public Sub DataGridView_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellDoubleClick
         Try
+            If e.RowIndex < 0 Then Exit Sub
             Dim NewForm As New frmSeeReadersData
-            NewForm.databind(DataGridView1.CurrentRow.Cells(0).Value) : NewForm.tabCtrl = MainForm.TabControl1
+            NewForm.databind(DataGridView1.Rows(e.RowIndex).Cells(0).Value) : NewForm.tabCtrl = MainForm.TabControl1
             Dim newTabPage As New TabPage : newTabPage.Parent = MainForm.TabControl1 : newTabPage.Text = NewForm.Text : newTabPage.Show()
             NewForm.tabPag = newTabPage
             NewForm.Show() : NewForm.cmdClose.Focus() : MainForm.TabControl1.SelectedTab = newTabPage

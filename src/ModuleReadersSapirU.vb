@@ -49,9 +49,9 @@ Module ModuleReadersSapirU
     ''' two 30-character parts plus a space.
     ''' </summary>
     Sub Save_Rec()
+        Dim cnTemp As New OleDbConnection
         Try
 
-            Dim cnTemp As New OleDbConnection
             Dim ds As New DataSet
             Dim da As OleDbDataAdapter
             Dim cmdb As OleDbCommandBuilder
@@ -109,6 +109,7 @@ Module ModuleReadersSapirU
             da.Update(ds, "DataReader")
             cnTemp.Close()
         Catch ex As Exception
+            cnTemp.Close()
             Share_Module.CMsgBox("התקלה הבאה אירעה" & vbCrLf & ex.Message)
         End Try
     End Sub

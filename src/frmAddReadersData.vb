@@ -76,9 +76,8 @@ Public Class frmAddReadersData
     End Sub
 
     Private Sub cmdOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOk.Click
-        ' BARC is always first name, space, last name, so it is empty only when the names were
-        ' never typed or ClearAll just ran.
-        If BARC.Text = "" Then
+        ' Both names are needed: BARC, first name, space, last name, is never empty itself.
+        If RFN.Text = "" Or RLN.Text = "" Then
             CMsgBox("חסר נתון")
             RFN.Focus()
             Exit Sub
@@ -110,8 +109,8 @@ Public Class frmAddReadersData
         End Try
 
         Me.Cursor = Cursors.WaitCursor
+        Dim cn As New OleDbConnection
         Try
-            Dim cn As New OleDbConnection
             Dim ds As New DataSet
             cn.ConnectionString = cnString
             cn.Open()
@@ -163,6 +162,7 @@ Public Class frmAddReadersData
             da.Update(ds, "DataReader")
             cn.Close()
         Catch ex As Exception
+            cn.Close()
             Me.Cursor = Cursors.Default
             CMsgBox("התקלה הבאה אירעה" & vbNewLine & ex.Message)
             Exit Sub

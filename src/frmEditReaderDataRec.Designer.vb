@@ -505,6 +505,7 @@ Partial Class frmEditReaderDataRec
         Me.TextBox2.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.TextBox2.Size = New System.Drawing.Size(337, 26)
         Me.TextBox2.TabIndex = 141
+        Me.TextBox2.Visible = False
         '
         'frmEditReaderDataRec
         '

@@ -3,7 +3,7 @@ Public Class frmFindReaderData
     ''Button Ok clicked - search button
 
     Private Sub frmFindCourse_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        RID.Focus()
+        Me.ActiveControl = RID
     End Sub
 
     Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click

@@ -89,6 +89,7 @@ Public Class frmSeeReadersData
             frm.LineID = CLng(LineID)
             frm.databind()
             frm.ShowDialog()
+            frm.Dispose()
             ' ShowDialog blocks until the edit dialog closes, so this reload shows the saved
             ' changes.
             databind(LineID)

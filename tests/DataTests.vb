@@ -125,6 +125,10 @@ Public Class DataTests
                    Dim list As FrmReadersData = Ui.Child(Of FrmReadersData)()
                    list.cmdAdd.PerformClick()
                    Dim add As frmAddReadersData = Ui.Child(Of frmAddReadersData)()
+                   add.RLN.Text = "Cohen"
+                   add.RID.Text = "776"
+                   add.cmdOk.PerformClick()
+                   Assert.Equal({"חסר נתון"}, Ui.Messages)
                    For i As Integer = 1 To 2
                        add.RFN.Text = "Dana"
                        add.RLN.Text = "Cohen"
@@ -147,12 +151,16 @@ Public Class DataTests
                    MainForm.MenuFindRData_Click()
                    Dim see As frmSeeReadersData = Ui.Child(Of frmSeeReadersData)()
                    Assert.Equal("Dana", see.RFN.Text)
+                   Dim clicked As Control = Nothing
                    Ui.Answer(Of frmEditReaderDataRec)(Sub(f)
+                                                          clicked = f.SugGroup.GetChildAtPoint(f.RPH.Location + New Size(5, 5), GetChildAtPointSkip.Invisible)
                                                           f.RCT.Text = "Haifa"
                                                           f.cmdOk.PerformClick()
                                                       End Sub)
                    see.cmdUpdate.PerformClick()
                    Assert.Equal("Haifa", see.RCT.Text)
+                   ' A click on the phone field reaches the phone field.
+                   Assert.Equal("RPH", clicked.Name)
                End Sub)
     End Sub
 
