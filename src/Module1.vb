@@ -16,7 +16,7 @@ Module Module1
     Public gbCounter As Long
     Public DefaultPrinterNameStr As String
     Public printerName As String
-    Public BarcodeFiled As String
+    Public BarcodeField As String
     Public ColorField As String
     Public MangProg As String
     Public HASAVAPathFile As String
@@ -313,8 +313,8 @@ Module Module1
             Else
                 excel.Visible = True
 
-                Dim excel_worcbooks As Microsoft.Office.Interop.Excel.Workbooks = excel.Workbooks
-                Dim xls_workbook As Microsoft.Office.Interop.Excel.Workbook = excel_worcbooks.Add
+                Dim excel_workbooks As Microsoft.Office.Interop.Excel.Workbooks = excel.Workbooks
+                Dim xls_workbook As Microsoft.Office.Interop.Excel.Workbook = excel_workbooks.Add
                 xls_sheet = xls_workbook.Sheets(1)
                 xls_sheet.Cells(1, 1) = sender.Text
 
@@ -857,7 +857,7 @@ Module Module1
                 End If
 
                 ExtFileRusit = srdat.ReadLine()
-                BarcodeFiled = srdat.ReadLine()
+                BarcodeField = srdat.ReadLine()
                 For j = 1 To 20
 
                     str = srdat.ReadLine()
@@ -1126,7 +1126,7 @@ Module Module1
         Return RetStr
     End Function
     '*************************************************************
-    Public Function DeleteDateTable() As Boolean
+    Public Function DeleteDataTable() As Boolean
         Try
             Dim str As String
             If IO.File.Exists(Application.StartupPath & "\empty\prinoren.mdb") Then

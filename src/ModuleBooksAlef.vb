@@ -18,11 +18,11 @@ Module ModuleBooksAlef
             mycnn.ConnectionString = cnString
             mycnn.Open()
             Dim sql As String = "select * from DataTbl"
-            Dim mycmd As System.Data.OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter(sql, mycnn)
+            Dim myDataAdapter As System.Data.OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter(sql, mycnn)
             'fill dataset
-            mycmd.Fill(ds, "DataTbl")
+            myDataAdapter.Fill(ds, "DataTbl")
             ' The builder makes the insert command that Update uses for the new row.
-            Dim cb As New OleDb.OleDbCommandBuilder(mycmd)
+            Dim cb As New OleDb.OleDbCommandBuilder(myDataAdapter)
 
             Dim line(15) As String
             Dim n As Integer = 1
@@ -104,7 +104,7 @@ Module ModuleBooksAlef
 
             ds.Tables("DataTbl").Rows.Add(NewRow)
 
-            mycmd.Update(ds, "DataTbl")
+            myDataAdapter.Update(ds, "DataTbl")
 
             mycnn.Close()
         Catch ex As Exception
@@ -116,8 +116,8 @@ Module ModuleBooksAlef
     Public Sub ReadAlefBooks(ByVal fileName As String)
         Dim sr As IO.StreamReader = Nothing
         Try
-            ' If DeleteDateTable returns False, the file is never opened.
-            If Not DeleteDateTable() Then Exit Sub
+            ' If DeleteDataTable returns False, the file is never opened.
+            If Not DeleteDataTable() Then Exit Sub
             sr = New IO.StreamReader(fileName, System.Text.Encoding.UTF8)
             Dim sa As String
             Do

@@ -84,9 +84,9 @@ Module ModuleBooksSapir
             dr("Collection") = Mid(CLO, 1, 50)
             dr("VolNum") = VolNum
 
-            ' CBR goes into Barcode1 only when BarcodeFiled is "CBR", and into Barcode2 otherwise.
+            ' CBR goes into Barcode1 only when BarcodeField is "CBR", and into Barcode2 otherwise.
             ' The two barcode images further down follow the same switch.
-            Select Case BarcodeFiled
+            Select Case BarcodeField
                 Case "CBR"
                     dr("Barcode1") = CBR
                     dr("Barcode2") = ""
@@ -269,7 +269,7 @@ Module ModuleBooksSapir
             Dim bc1 As OnBarcode.Barcode.Linear
             bc1 = New OnBarcode.Barcode.Linear
             bc1.Type = CType(4, OnBarcode.Barcode.BarcodeType)
-            If BarcodeFiled = "CBR" Then
+            If BarcodeField = "CBR" Then
                 bc1.Data = CBR
             Else
                 bc1.Data = SN & "$M" & CNC
@@ -286,7 +286,7 @@ Module ModuleBooksSapir
             Dim bc2 As OnBarcode.Barcode.Linear
             bc2 = New OnBarcode.Barcode.Linear
             bc2.Type = CType(4, OnBarcode.Barcode.BarcodeType)
-            If BarcodeFiled <> "CBR" Then
+            If BarcodeField <> "CBR" Then
                 bc2.Data = CBR
             Else
                 bc2.Data = SN & "$M" & CNC
@@ -312,7 +312,7 @@ Module ModuleBooksSapir
 
     ''' <summary>
     ''' Reads a tagged text file of "TAG:value" lines, in which a line starting with "@@:" ends a
-    ''' record. The label table is emptied first, and nothing is read if DeleteDateTable returns
+    ''' record. The label table is emptied first, and nothing is read if DeleteDataTable returns
     ''' False.
     ''' </summary>
     Public Sub ReadSapirBooks(ByVal fileName As String, ByVal russit As Boolean)
@@ -322,7 +322,7 @@ Module ModuleBooksSapir
             Dim line As String
             Dim i, i1, count As Integer
             Dim par, [rem] As String
-            If DeleteDateTable() = False Then Exit Sub
+            If DeleteDataTable() = False Then Exit Sub
             Try
 
             Catch ex As Exception
@@ -429,8 +429,8 @@ Module ModuleBooksSapir
             Dim i1 As Long
             Dim fileNamesub As String
             Dim myColumnIndex As Integer
-            Dim myProductName As String
-            If DeleteDateTable() = False Then Exit Sub
+            Dim myColumnName As String
+            If DeleteDataTable() = False Then Exit Sub
             fileNamesub = fileName
 
             Dim myDataSet As New DataSet()
@@ -474,39 +474,39 @@ Module ModuleBooksSapir
                     ' reader, CA gets no extra "?" handling here beyond the trim in Save_Rec.
                     init_rec()
                     For myColumnIndex = 0 To myDataSet.Tables(0).Columns.Count() - 1
-                        myProductName = myDataSet.Tables(0).Columns.Item(myColumnIndex).ToString()
-                        If myProductName = "title" Then
+                        myColumnName = myDataSet.Tables(0).Columns.Item(myColumnIndex).ToString()
+                        If myColumnName = "title" Then
                             TI = myDataSet.Tables(0).Rows(i1)(myColumnIndex).ToString
-                        ElseIf myProductName = "author" Then
+                        ElseIf myColumnName = "author" Then
                             AU = myDataSet.Tables(0).Rows(i1)(myColumnIndex).ToString
-                        ElseIf myProductName = "itemNo" Then
+                        ElseIf myColumnName = "itemNo" Then
                             SN = myDataSet.Tables(0).Rows(i1)(myColumnIndex).ToString
-                        ElseIf myProductName = "cutter" Then
+                        ElseIf myColumnName = "cutter" Then
                             CA = myDataSet.Tables(0).Rows(i1)(myColumnIndex).ToString
-                        ElseIf myProductName = "CN1" Then
+                        ElseIf myColumnName = "CN1" Then
                             CN1 = myDataSet.Tables(0).Rows(i1)(myColumnIndex).ToString
-                        ElseIf myProductName = "dewey" Then
+                        ElseIf myColumnName = "dewey" Then
                             CN = myDataSet.Tables(0).Rows(i1)(myColumnIndex).ToString
-                        ElseIf myProductName = "copyNo" Then
+                        ElseIf myColumnName = "copyNo" Then
                             CNC = myDataSet.Tables(0).Rows(i1)(myColumnIndex).ToString
-                        ElseIf myProductName = "copyLocation" Then
+                        ElseIf myColumnName = "copyLocation" Then
                             CLO = myDataSet.Tables(0).Rows(i1)(myColumnIndex).ToString
-                        ElseIf myProductName = "copyClass" Then
+                        ElseIf myColumnName = "copyClass" Then
                             CCL = myDataSet.Tables(0).Rows(i1)(myColumnIndex).ToString
-                        ElseIf myProductName = "barcode" Then
+                        ElseIf myColumnName = "barcode" Then
                             CBR = myDataSet.Tables(0).Rows(i1)(myColumnIndex).ToString
-                        ElseIf myProductName = "materialType" Then
+                        ElseIf myColumnName = "materialType" Then
                             TY = myDataSet.Tables(0).Rows(i1)(myColumnIndex).ToString
 
-                        ElseIf myProductName = "issueNumber" Then
+                        ElseIf myColumnName = "issueNumber" Then
                             ISNO = myDataSet.Tables(0).Rows(i1)(myColumnIndex).ToString
-                        ElseIf myProductName = "issueDescription" Then
+                        ElseIf myColumnName = "issueDescription" Then
                             ISDS = myDataSet.Tables(0).Rows(i1)(myColumnIndex).ToString
-                        ElseIf myProductName = "copyVolume" Then
+                        ElseIf myColumnName = "copyVolume" Then
                             CVO = myDataSet.Tables(0).Rows(i1)(myColumnIndex).ToString
-                        ElseIf myProductName = "SubType" Then
+                        ElseIf myColumnName = "SubType" Then
                             VolNum = myDataSet.Tables(0).Rows(i1)(myColumnIndex).ToString
-                        ElseIf myProductName = "color" Then
+                        ElseIf myColumnName = "color" Then
                             color = myDataSet.Tables(0).Rows(i1)(myColumnIndex).ToString
                         End If
                     Next myColumnIndex

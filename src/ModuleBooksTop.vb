@@ -14,7 +14,7 @@ Module ModuleBooksTop
     Dim SN As String
     Dim CopyNum As String
     Dim SubSite As String
-    Dim Cuter As String
+    Dim Cutter As String
     Dim Site As String
     Dim SubSug As String
     Dim barcode As String
@@ -31,7 +31,7 @@ Module ModuleBooksTop
             SN = ""
             CopyNum = ""
             SubSite = ""
-            Cuter = ""
+            Cutter = ""
             Site = ""
             SubSug = ""
             barcode = ""
@@ -87,7 +87,7 @@ Module ModuleBooksTop
             newRow("Barcode2") = "*" & barcode & "*"
             newRow("Category1") = Mid(SortCode, 1, 50)
             newRow("Category2") = Mid(Volume, 1, 50)
-            newRow("Category3") = Mid(Cuter, 1, 50)
+            newRow("Category3") = Mid(Cutter, 1, 50)
             ' The loop leaves c equal to lines.Length, and the next loop blanks Line columns from
             ' there up to Line4. For example, two sort-code words fill Line1 and Line2 and blank
             ' Line3 and Line4.
@@ -198,7 +198,7 @@ Module ModuleBooksTop
         Try
             MainForm.Cursor = Cursors.WaitCursor
             ' A False result stops the import before anything is read.
-            If Not Module1.DeleteDateTable Then
+            If Not Module1.DeleteDataTable Then
                 MainForm.Cursor = Cursors.Default
                 Exit Sub
             End If
@@ -243,12 +243,12 @@ Module ModuleBooksTop
                     SortCode = cutEndSpaceLeft(cutEndSpaceRight(d1.Rows(i)(4).ToString, " "), " ")
                     Volume = cutEndSpaceLeft(cutEndSpaceRight(d1.Rows(i)(5).ToString, " "), " ")
                     SubSite = cutEndSpaceLeft(cutEndSpaceRight(d1.Rows(i)(6).ToString, " "), " ")
-                    Cuter = cutEndSpaceLeft(cutEndSpaceRight(d1.Rows(i)(7).ToString, " "), " ")
+                    Cutter = cutEndSpaceLeft(cutEndSpaceRight(d1.Rows(i)(7).ToString, " "), " ")
                     SubSug = cutEndSpaceLeft(cutEndSpaceRight(d1.Rows(i)(8).ToString, " "), " ")
                     Site = cutEndSpaceLeft(cutEndSpaceRight(d1.Rows(i)(9).ToString, " "), " ")
-                    ' Here the lines come from Cuter. Save_Rec uses them only when SortCode is not
+                    ' Here the lines come from Cutter. Save_Rec uses them only when SortCode is not
                     ' empty.
-                    lines = Cuter.Split(New Char() {" "c})
+                    lines = Cutter.Split(New Char() {" "c})
                     Save_Rec()
                     ' The counter refreshes on rows 0, 7, 14 and so on.
                     If i Mod 7 = 0 Then
@@ -275,13 +275,13 @@ Module ModuleBooksTop
 
     ''' <summary>
     ''' Fixed-width layout with 1-based positions: serial 1–6, copy 7–9, title 10–29, author 30–49,
-    ''' sort code 50–69, volume 70–89, SubSug 90–91, SubSite 92–94, Cuter 95–109, Site 125–126.
+    ''' sort code 50–69, volume 70–89, SubSug 90–91, SubSite 92–94, Cutter 95–109, Site 125–126.
     ''' </summary>
     Public Sub ReadTopBooks(ByVal fileName As String)
         Dim stin1 As String
         Dim i As Integer
         Try
-            If Not Module1.DeleteDateTable Then Exit Sub
+            If Not Module1.DeleteDataTable Then Exit Sub
             ' File number 1 is fixed. LockWrite lets others read the file while it is open but not
             ' write to it.
             FileOpen(1, fileName, OpenMode.Input, OpenAccess.Read, OpenShare.LockWrite)
@@ -311,7 +311,7 @@ Module ModuleBooksTop
                         Volume = heb1(dos2win(cutEndSpaceLeft(cutEndSpaceRight(Mid(stin1, 70, 20), " "), " ")))
                         SubSug = heb1(dos2win(cutEndSpaceLeft(cutEndSpaceRight(Mid(stin1, 90, 2), " "), " ")))
                         SubSite = heb1(dos2win(cutEndSpaceLeft(cutEndSpaceRight(Mid(stin1, 92, 3), " "), " ")))
-                        Cuter = heb1(dos2win(cutEndSpaceLeft(cutEndSpaceRight(Mid(stin1, 95, 15), " "), " ")))
+                        Cutter = heb1(dos2win(cutEndSpaceLeft(cutEndSpaceRight(Mid(stin1, 95, 15), " "), " ")))
                         Site = heb1(dos2win(cutEndSpaceLeft(cutEndSpaceRight(Mid(stin1, 125, 2), " "), " ")))
 
 

@@ -120,7 +120,7 @@ Module ModuleReadersSapirU
         Dim temp1 As Integer
         Try
 
-            If Not DeleteDateTable() Then
+            If Not DeleteDataTable() Then
                 Exit Sub
             End If
 

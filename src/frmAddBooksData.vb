@@ -116,9 +116,9 @@ Public Class frmAddBooksData
         ' The text is converted to Integer. Input is digits only, up to 4 characters, so 0 to
         ' 9999. With 0 the loop saves nothing, but the saved message still shows and the form is
         ' cleared.
-        Dim HowMach As Integer = recToOpen.Text
+        Dim HowMany As Integer = recToOpen.Text
 
-        For i As Integer = 1 To HowMach
+        For i As Integer = 1 To HowMany
             Cursor = Cursors.WaitCursor
 
             Dim cn As New System.Data.OleDb.OleDbConnection()

@@ -54,13 +54,13 @@ Friend Class frmEditConfig
                 GroupBoxBarcodeSapir.Enabled = True
                 GroupBoxColorField.Enabled = True
                 GroupBoxColorField1.Enabled = True
-                If BarcodeFiled = "CBR" Then RadioButtonCBR.Checked = True Else RadioButtonSNCNC.Checked = True
+                If BarcodeField = "CBR" Then RadioButtonCBR.Checked = True Else RadioButtonSNCNC.Checked = True
             Case "sapirxml"
                 MangProgSapirXML.Checked = True
                 GroupBoxBarcodeSapir.Enabled = True
                 GroupBoxColorField.Enabled = True
                 GroupBoxColorField1.Enabled = True
-                If BarcodeFiled = "CBR" Then RadioButtonCBR.Checked = True Else RadioButtonSNCNC.Checked = True
+                If BarcodeField = "CBR" Then RadioButtonCBR.Checked = True Else RadioButtonSNCNC.Checked = True
 			Case "top" 'עיתוני תל אביב - לא בשימוש למעט שחזור
 				MangProgTop.Checked = True
                 Collection.Checked = True
@@ -142,50 +142,50 @@ Friend Class frmEditConfig
 	
 	Private Sub write_tavitconf()
 		Dim i As Integer
-		Dim rezS As String = ""
+		Dim BarcodeFieldStr As String = ""
 		Dim MangProgStr As String = ""
 
-		Dim rezf As String = ""
+		Dim ColorFieldStr As String = ""
 
         Dim streamW As System.IO.StreamWriter
 
 
-		' Only the two Sapir choices keep a barcode field. For every other choice rezS stays
-		' empty, and that empty value is what ends up in BarcodeFiled.
+		' Only the two Sapir choices keep a barcode field. For every other choice BarcodeFieldStr
+		' stays empty, and that empty value is what ends up in BarcodeField.
 		If MangProgSapir.Checked Then
 			MangProgStr = "sapir"
-			If RadioButtonCBR.Checked Then rezS = "CBR" Else rezS = "SNCNC"
+			If RadioButtonCBR.Checked Then BarcodeFieldStr = "CBR" Else BarcodeFieldStr = "SNCNC"
         ElseIf MangProgSapirXML.Checked Then
             MangProgStr = "sapirxml"
-            If RadioButtonCBR.Checked Then rezS = "CBR" Else rezS = "SNCNC"
+            If RadioButtonCBR.Checked Then BarcodeFieldStr = "CBR" Else BarcodeFieldStr = "SNCNC"
         ElseIf MangProgTop.Checked Then
 			MangProgStr = "top"
-			rezS = ""
+			BarcodeFieldStr = ""
         ElseIf MangProgAlef.Checked Then
             MangProgStr = "alef"
-            rezS = ""
+            BarcodeFieldStr = ""
         ElseIf MangProgAlma.Checked Then
             MangProgStr = "alma"
-            rezS = ""
+            BarcodeFieldStr = ""
         Else
             MangProgStr = "top_csv"
-            BarcodeFiled = ""
+            BarcodeField = ""
         End If
 		
 		If ccl.Checked Then
-			rezf = "CCL"
+			ColorFieldStr = "CCL"
 		ElseIf ty.Checked Then 
-			rezf = "TY"
+			ColorFieldStr = "TY"
 		ElseIf clo.Checked Then 
-			rezf = "CLO"
+			ColorFieldStr = "CLO"
         ElseIf ca.Checked Then
-            rezf = "CA"
+            ColorFieldStr = "CA"
         ElseIf CN1.Checked Then
-            rezf = "CN1"
+            ColorFieldStr = "CN1"
         ElseIf CN1CLO.Checked Then
-            rezf = "CN1CLO"
+            ColorFieldStr = "CN1CLO"
         Else
-            rezf = "Collection"
+            ColorFieldStr = "Collection"
         End If
 
         ' The KeyPress filter and MaxLength 2 keep typing to 0-99. An empty or pasted non-numeric
@@ -201,12 +201,12 @@ Friend Class frmEditConfig
         ' The in-memory settings change here even if the file write below fails, because the catch
         ' only shows the message.
         MangProg = MangProgStr
-        BarcodeFiled = rezS
+        BarcodeField = BarcodeFieldStr
         HASAVAPathFile = txtPathFile.Text
         ExtFileBooks = txtExtFileBooks.Text
         ExtFileRusit = txtExtFileRusit.Text
         SortCode = CInt(txtSortCode.Text)
-        ColorField = rezf
+        ColorField = ColorFieldStr
 
         ' An empty or non-numeric field or zero becomes 1, so the stored length is never below 1.
         If Not IsNumeric(txtColorValLength.Text) Then
@@ -249,7 +249,7 @@ Friend Class frmEditConfig
             streamW.WriteLine(txtExtFileBooks.Text)
             streamW.WriteLine(txtExtFileRusit.Text)
 
-            streamW.WriteLine(BarcodeFiled)
+            streamW.WriteLine(BarcodeField)
             For i = 1 To 20
                 streamW.WriteLine("")
             Next
@@ -429,10 +429,10 @@ Friend Class frmEditConfig
                 ' Doubling each quote keeps a key that contains ' inside one SQL string literal.
                 strsql = "insert into PrgConf (AlmaAPIkey) VALUES ('" & Replace(AlmaAPIkey, "'", "''") & "')"
 
-                Dim log As Boolean = Share_Module.ExecuteData(strsql, cnConfString)
+                Dim saved As Boolean = Share_Module.ExecuteData(strsql, cnConfString)
 
                 ' "Saved" is shown only when the insert reports success.
-                If log Then
+                If saved Then
                     Share_Module.IMsgBox("נשמר")
                 End If
 

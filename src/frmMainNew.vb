@@ -613,8 +613,8 @@ Public Class frmMainNew
                         CMsgBox("תקלה במחיקה" & vbCrLf & "אנא פנה לחברת אלון")
                         Exit Sub
                     End If
-                    ' The success message appears only when DeleteDateTable returns True.
-                    If DeleteDateTable() Then IMsgBox("הפעולה הסתיימה")
+                    ' The success message appears only when DeleteDataTable returns True.
+                    If DeleteDataTable() Then IMsgBox("הפעולה הסתיימה")
                 Else
                     CMsgBox("הפעולה בוטלה")
                 End If

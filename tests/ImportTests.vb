@@ -41,7 +41,7 @@ Public Class ImportTests
                    Assert.True(IsDBNull(Book(1)("pic")))
                    Assert.Contains("Title=Book Two", Ui.Reports.Single())
                    ' With the barcode in SNCNC the serial and copy take Barcode1's picture.
-                   BarcodeFiled = "SNCNC"
+                   BarcodeField = "SNCNC"
                    ReadSapirBooks(Ui.Folder & "/barcode1.txt", False)
                    Assert.Equal({"", "5001"}, {Book(0)("Barcode1"), Book(0)("Barcode2")})
                    Assert.Equal(CType(first("BarcodePic2"), Byte()), CType(Book(0)("barcodePic"), Byte()))

@@ -27,7 +27,7 @@ Public Class StartTests
         Ui.Run(Sub()
                    Ui.Start()
                    Assert.Equal("sapir", MangProg)
-                   Assert.Equal("CBR", BarcodeFiled)
+                   Assert.Equal("CBR", BarcodeField)
                    Dim columns As DataColumnCollection = Ui.Rows("select * from DataTbl").Columns
                    Assert.True(columns.Contains("custName") And columns.Contains("comma1") And columns.Contains("color") And columns.Contains("CVO"))
                    Assert.Equal(0, Ui.Rows("select * from PrgConf", "prinorenConf.mdb").Rows.Count)
