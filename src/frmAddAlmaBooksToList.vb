@@ -53,7 +53,7 @@ Public Class frmAddAlmaBooksToList
         End If
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdReadFromFile.Click
+    Private Sub cmdReadFromFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdReadFromFile.Click
         Try
             Dim fileName As String
 

@@ -1,7 +1,7 @@
 Imports System.Data.OleDb
 Public Class frmAddColor
 
-    Private Sub frmAddItem_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmAddColor_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         val.Focus()
     End Sub
 
@@ -99,14 +99,14 @@ Public Class frmAddColor
         Me.Close()
     End Sub
 
-    Private Sub f1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles val.KeyPress
+    Private Sub val_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles val.KeyPress
         Select Case Asc(e.KeyChar)
             ' Enter moves on to the picture field instead of saving.
             Case 13 : picPath.Focus()
         End Select
     End Sub
 
-    Private Sub f2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles picPath.KeyPress
+    Private Sub picPath_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles picPath.KeyPress
         Select Case Asc(e.KeyChar)
             Case 13 : cmdOk.Focus()
         End Select

@@ -1,6 +1,6 @@
 Public Class frmFindBooksData
 
-    Private Sub frmFindCourse_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmFindBooksData_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Me.ActiveControl = Me.SerialNum
     End Sub
 

@@ -2,7 +2,7 @@ Public Class frmFindReaderData
     ''find readers by serial number, name or address
     ''Button Ok clicked - search button
 
-    Private Sub frmFindCourse_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmFindReaderData_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.ActiveControl = RID
     End Sub
 
