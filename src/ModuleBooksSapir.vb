@@ -268,7 +268,7 @@ Module ModuleBooksSapir
             ' and size settings.
             Dim bc1 As OnBarcode.Barcode.Linear
             bc1 = New OnBarcode.Barcode.Linear
-            bc1.Type = CType(4, OnBarcode.Barcode.BarcodeType)
+            bc1.Type = OnBarcode.Barcode.BarcodeType.CODE39
             If BarcodeField = "CBR" Then
                 bc1.Data = CBR
             Else
@@ -285,7 +285,7 @@ Module ModuleBooksSapir
 
             Dim bc2 As OnBarcode.Barcode.Linear
             bc2 = New OnBarcode.Barcode.Linear
-            bc2.Type = CType(4, OnBarcode.Barcode.BarcodeType)
+            bc2.Type = OnBarcode.Barcode.BarcodeType.CODE39
             If BarcodeField <> "CBR" Then
                 bc2.Data = CBR
             Else
@@ -323,10 +323,6 @@ Module ModuleBooksSapir
             Dim i, i1, count As Integer
             Dim par, [rem] As String
             If DeleteDataTable() = False Then Exit Sub
-            Try
-
-            Catch ex As Exception
-            End Try
             ' The file is decoded as UTF-16 (Encoding.Unicode). A file saved in any other encoding
             ' will be read as wrong characters.
             Dim file As New System.IO.StreamReader(fileName, System.Text.Encoding.Unicode)
@@ -427,11 +423,9 @@ Module ModuleBooksSapir
 
 
             Dim i1 As Long
-            Dim fileNamesub As String
             Dim myColumnIndex As Integer
             Dim myColumnName As String
             If DeleteDataTable() = False Then Exit Sub
-            fileNamesub = fileName
 
             Dim myDataSet As New DataSet()
             ' The CopyData columns are predeclared as strings so that matching elements are read
@@ -454,7 +448,7 @@ Module ModuleBooksSapir
             myDataTable.Columns.Add("SubType", GetType(System.String))
             myDataTable.Columns.Add("color", GetType(System.String))
             myDataSet.Tables.Add(myDataTable)
-            fs = New FileStream(fileNamesub, FileMode.Open)
+            fs = New FileStream(fileName, FileMode.Open)
             Dim xmlSettings As New XmlReaderSettings()
             ' DTDs are skipped and no external resources are fetched while reading.
             xmlSettings.DtdProcessing = DtdProcessing.Ignore

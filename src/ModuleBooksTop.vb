@@ -59,8 +59,6 @@ Module ModuleBooksTop
             Dim da As OleDbDataAdapter
             Dim cmdb As OleDbCommandBuilder
             Dim newRow As DataRow
-            Dim t As Integer
-            Dim t1 As Integer
             Dim strSQL As String
             Dim color As String
             Dim imagefile As String
@@ -92,9 +90,7 @@ Module ModuleBooksTop
             ' there up to Line4. For example, two sort-code words fill Line1 and Line2 and blank
             ' Line3 and Line4.
             If SortCode <> "" Then
-                t = 0
-                t1 = lines.Length - 1
-                For c = t To t1
+                For c = 0 To lines.Length - 1
                     newRow("Line" & c + 1) = lines(c)
                 Next c
             Else
@@ -214,7 +210,6 @@ Module ModuleBooksTop
 
             Dim adapter As OleDbDataAdapter = New OleDbDataAdapter()
             Dim connection As OleDbConnection = New OleDbConnection(connectionstring)
-            Dim sheet As Integer
 
             Try
                 Dim cmd As OleDbCommand = New OleDbCommand("SELECT * FROM [TopCsv$]", connection)
@@ -222,9 +217,8 @@ Module ModuleBooksTop
                 adapter.SelectCommand = cmd
 
                 Dim ds As DataSet = New DataSet()
-                sheet = 0
                 adapter.Fill(ds)
-                d1 = ds.Tables(sheet)
+                d1 = ds.Tables(0)
                 For i = 0 To d1.Rows.Count - 1
                     init_rec()
 

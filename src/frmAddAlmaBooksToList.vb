@@ -257,10 +257,9 @@ Public Class frmAddAlmaBooksToList
             dtRow("comma1") = "-"
             '---------------------- update dot pic -----------------------
             Dim picFile As String
-            Dim colorstrkey As String = internal_note_2
             picFile = ""
-            If colorstrkey <> "" Then
-                picFile = getColorPic(colorstrkey, ColorValSearch)
+            If internal_note_2 <> "" Then
+                picFile = getColorPic(internal_note_2, ColorValSearch)
                 If picFile <> "" Then
                     If File.Exists(picFile) Then
 

@@ -69,7 +69,7 @@ Public Class frmAddReadersData
     End Sub
     Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
         ' Only Yes clears the form. Any other answer keeps what was typed.
-        If MsgBox("האם לבטל?", CType(MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, MsgBoxStyle), "ביטול") <> MsgBoxResult.Yes Then
+        If MsgBox("האם לבטל?", MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "ביטול") <> MsgBoxResult.Yes Then
         Else
             ClearAll()
         End If
@@ -151,7 +151,7 @@ Public Class frmAddReadersData
                 End If
             End If
             Dim myBarcode As New OnBarcode.Barcode.Linear
-            myBarcode.Type = CType(4, OnBarcode.Barcode.BarcodeType)
+            myBarcode.Type = OnBarcode.Barcode.BarcodeType.CODE39
             ' The barcode encodes RID, while the duplicate check uses the name in BARC.
             myBarcode.Data = RID.Text
             myBarcode.X = 1

@@ -378,12 +378,11 @@ Public Class frmMainNew
     End Sub
 
     Private Sub Change_BackgroundImage(ByVal _path As String)
-        Dim STR_path As String = _path
         Me.BackgroundImageLayout = ImageLayout.None
-        If System.IO.File.Exists(STR_path) = True Then
+        If System.IO.File.Exists(_path) = True Then
             ' Image.FromStream needs its stream to stay open for as long as the image is used, so
             ' this stream is not closed here.
-            Dim tmp As System.IO.FileStream = System.IO.File.OpenRead(STR_path) 'This will loaded the image
+            Dim tmp As System.IO.FileStream = System.IO.File.OpenRead(_path) 'This will loaded the image
             Me.BackgroundImage = System.Drawing.Image.FromStream(tmp)  '--->Assigning it to background here
         End If
     End Sub

@@ -126,11 +126,9 @@ Public Class frmSeeBooksData
     Private Sub cmdUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdUpdate.Click
         Try
             Dim frmEditMem As New frmEditBooksDataRec
-            Dim Num As Long
             ' Converts the String LineID to Long implicitly. An empty or non-numeric LineID throws
             ' into the Catch.
-            Num = Me.LineID
-            frmEditMem.LineID = Num
+            frmEditMem.LineID = Me.LineID
             frmEditMem.databind()
             frmEditMem.ShowDialog()
             frmEditMem.Dispose()
