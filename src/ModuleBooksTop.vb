@@ -158,7 +158,7 @@ Module ModuleBooksTop
 
             ' Module width 1, height 25, and no human-readable text under the bars.
             Dim b As New OnBarcode.Barcode.Linear
-            b.Type = OnBarcode.Barcode.BarcodeType.Code39
+            b.Type = OnBarcode.Barcode.BarcodeType.CODE39
             b.Data = barcode
             b.X = 1
             b.Y = 25

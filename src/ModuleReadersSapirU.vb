@@ -96,7 +96,7 @@ Module ModuleReadersSapirU
 
             ' The reader card barcode encodes RID.
             Dim b As New OnBarcode.Barcode.Linear
-            b.Type = OnBarcode.Barcode.BarcodeType.Code39
+            b.Type = OnBarcode.Barcode.BarcodeType.CODE39
             b.Data = RID
             b.X = 1
             b.Y = 25
