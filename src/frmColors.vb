@@ -74,6 +74,7 @@ Friend Class frmColors
         Try
             Dim f As New frmAddColor
             f.ShowDialog()
+            f.Dispose()
             Call subrefresh()
         Catch ex As Exception
             Me.Cursor = System.Windows.Forms.Cursors.Default
@@ -95,6 +96,7 @@ Friend Class frmColors
                 End If
                 f.ShowDialog()
                 If f.PictureBox1.Image IsNot Nothing Then f.PictureBox1.Image.Dispose()
+                f.Dispose()
                 ' The reload makes a new BindingSource, so any active filter is dropped.
                 Call subrefresh()
             ElseIf GridAction = CellDoubleClickAction.GetRec Then

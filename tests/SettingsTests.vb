@@ -81,13 +81,17 @@ Public Class SettingsTests
                    Dim colours As New frmColors
                    colours.GridAction = CellDoubleClickAction.EditRec
                    colours.Show()
+                   Dim added As frmAddColor = Nothing
                    Ui.Answer(Of frmAddColor)(Sub(f)
+                                                 added = f
                                                  f.val.Text = "R1"
                                                  f.cmdOk.PerformClick()
                                                  f.picPath.Text = red
                                                  f.cmdOk.PerformClick()
                                              End Sub)
                    colours.cmdAdd.PerformClick()
+                   ' A closed dialog is disposed at once: one left to Mono's finalizer ends the program.
+                   Assert.True(added.IsDisposed)
                    Ui.Answer(Of frmAddColor)(Sub(f)
                                                  f.val.Text = "R1"
                                                  f.picPath.Text = red
@@ -105,11 +109,14 @@ Public Class SettingsTests
                    colours.subrefresh()
                    ' A refresh lets the pictures that it replaces go.
                    Assert.Throws(Of ArgumentException)(Function() shown.Width)
+                   Dim edited As frmEditColor = Nothing
                    Ui.Answer(Of frmEditColor)(Sub(f)
+                                                  edited = f
                                                   f.val.Text = "RED"
                                                   f.cmdOk.PerformClick()
                                               End Sub)
                    Ui.DoubleClick(colours.DataGridView1, 0)
+                   Assert.True(edited.IsDisposed)
                    ColorValLength = 3
                    Assert.Equal(red, getColorPic("REDDISH", "START"))
                    Assert.Equal("", getColorPic("REDDISH", "ALL"))
